@@ -1,0 +1,63 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tabMainForm As System.Windows.Forms.TabControl
+    Friend WithEvents tabPageBlockDiagram As System.Windows.Forms.TabPage
+    Friend WithEvents tabPageTransmitControls As System.Windows.Forms.TabPage
+    Friend WithEvents tabTransmitControls As System.Windows.Forms.TabControl
+    Friend WithEvents tabTxCal As System.Windows.Forms.TabPage
+    Friend WithEvents tabTxVgaFeSet As System.Windows.Forms.TabPage
+    Friend WithEvents tabPageReceiveControls As System.Windows.Forms.TabPage
+    Friend WithEvents tabTxEnWarmup As System.Windows.Forms.TabPage
+    Friend WithEvents mainStatusStrip As System.Windows.Forms.StatusStrip
+    Friend WithEvents toolStrLblWebLink As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents toolStrLblConnectionStatus As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents InstallIODriversToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents EVBConnectionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents pbCompanyLogo As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lblAdapterSn As System.Windows.Forms.Label
+    Friend WithEvents cbAdapterSerialNumbers As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents rtbDeviceInfo As System.Windows.Forms.RichTextBox
+    Friend WithEvents cbChipAddress As System.Windows.Forms.ComboBox
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents chkGlobalWrite As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolStripProgressBar As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents ControlToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ResetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSentLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tabPageLog As System.Windows.Forms.TabPage
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents VerifyEveryWriteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TableLayoutPanel10 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents btnSaveFieldLog As System.Windows.Forms.Button
+    Friend WithEvents btnClearFieldLog As System.Windows.Forms.Button
+    Friend WithEvents Label126 As System.Windows.Forms.Label
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents Label128 As System.Windows.Forms.Label
+    Friend WithEvents Label129 As System.Windows.Forms.Label
+    Friend WithEvents Label130 As System.Windows.Forms.Label
+    Friend WithEvents tabPageRegisterLog As System.Windows.Forms.TabPage
+    Friend WithEvents TableLayoutPanel11 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents btnSaveRegisterLog As System.Windows.Forms.Button
+    Friend WithEvents btnClearRegisterLog As System.Windows.Forms.Button
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents Label131 As System.Windows.Forms.Label
+    Friend WithEvents Label132 As System.Windows.Forms.Label
+    Friend WithEvents Label133 As System.Windows.Forms.Label
+    Friend WithEvents Label134 As System.Windows.Forms.Label
+    Friend WithEvents btnSetDefaults As System.Windows.Forms.Button
+    Friend WithEvents btnReadAllRegister As System.Windows.Forms.Button
+End Class
