@@ -20,7 +20,7 @@ Partial Public Class f57xx
             End If
             ' The value returned relies on read_TX_PPF having refreshed pvt_TX_PPF_Q. If that read
             ' throws, the exception reaches the caller and nothing is returned.
-            Return pvt_TX_PPF_Q
+            Return CUShort(pvt_TX_PPF_Q)
         End Get
 
         Set(ByVal value As UInt16)
@@ -55,7 +55,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TX_MXR_CAL()
             End If
-            Return pvt_TX_MXR_SPARE
+            Return CUShort(pvt_TX_MXR_SPARE)
         End Get
 
         Set(ByVal value As UInt16)
@@ -83,7 +83,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TX_MXR_CAL()
             End If
-            Return pvt_TX_MXR_TAIL_IBIAS
+            Return CUShort(pvt_TX_MXR_TAIL_IBIAS)
         End Get
 
         Set(ByVal value As UInt16)
@@ -106,7 +106,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TX_MXR_CAL()
             End If
-            Return pvt_TX_MXR_TAIL_QBIAS
+            Return CUShort(pvt_TX_MXR_TAIL_QBIAS)
         End Get
 
         Set(ByVal value As UInt16)
@@ -133,7 +133,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TX_LO_ICAL()
             End If
-            Return pvt_TXVGA_BIAS
+            Return CUShort(pvt_TXVGA_BIAS)
         End Get
 
         Set(ByVal value As UInt16)
@@ -162,7 +162,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TX_LO_ICAL()
             End If
-            Return pvt_TX_MXR_DIFF_IBIAS
+            Return CUShort(pvt_TX_MXR_DIFF_IBIAS)
         End Get
 
         Set(ByVal value As UInt16)
@@ -188,7 +188,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TX_LO_QCAL()
             End If
-            Return pvt_TX_MXR_BIAS
+            Return CUShort(pvt_TX_MXR_BIAS)
         End Get
 
         Set(ByVal value As UInt16)
@@ -213,7 +213,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TX_LO_QCAL()
             End If
-            Return pvt_TX_MXR_DIFF_QBIAS
+            Return CUShort(pvt_TX_MXR_DIFF_QBIAS)
         End Get
 
         Set(ByVal value As UInt16)
@@ -240,7 +240,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TX_LO_VCM()
             End If
-            Return pvt_TX_LODRV_BIAS
+            Return CUShort(pvt_TX_LODRV_BIAS)
         End Get
 
         Set(ByVal value As UInt16)
@@ -264,7 +264,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TX_LO_VCM()
             End If
-            Return pvt_TX_LO_VCM_CMN
+            Return CUShort(pvt_TX_LO_VCM_CMN)
         End Get
 
         Set(ByVal value As UInt16)
@@ -287,7 +287,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TX_LO_VCM()
             End If
-            Return pvt_TX_LO_VCM_I
+            Return CUShort(pvt_TX_LO_VCM_I)
         End Get
 
         Set(ByVal value As UInt16)
@@ -310,7 +310,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TX_LO_VCM()
             End If
-            Return pvt_TX_LO_VCM_Q
+            Return CUShort(pvt_TX_LO_VCM_Q)
         End Get
 
         Set(ByVal value As UInt16)
@@ -337,7 +337,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TX_SPARE()
             End If
-            Return pvt_TX_DRV_BG_PT
+            Return CUShort(pvt_TX_DRV_BG_PT)
         End Get
 
         Set(ByVal value As UInt16)
@@ -362,7 +362,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TX_SPARE()
             End If
-            Return pvt_TX_PA_CASC_CAP
+            Return CUShort(pvt_TX_PA_CASC_CAP)
         End Get
 
         Set(ByVal value As UInt16)
@@ -385,7 +385,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TX_SPARE()
             End If
-            Return pvt_TX_PA_OUT_MATCH
+            Return CUShort(pvt_TX_PA_OUT_MATCH)
         End Get
 
         Set(ByVal value As UInt16)
@@ -408,7 +408,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TX_SPARE()
             End If
-            Return pvt_TX_DRV_INTER_MATCH
+            Return CUShort(pvt_TX_DRV_INTER_MATCH)
         End Get
 
         Set(ByVal value As UInt16)
@@ -431,7 +431,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TX_SPARE()
             End If
-            Return pvt_TX_DRV_IN_MATCH
+            Return CUShort(pvt_TX_DRV_IN_MATCH)
         End Get
 
         Set(ByVal value As UInt16)
@@ -454,7 +454,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TX_SPARE()
             End If
-            Return pvt_TX_DRV_CASC_BIAS
+            Return CUShort(pvt_TX_DRV_CASC_BIAS)
         End Get
 
         Set(ByVal value As UInt16)
@@ -475,7 +475,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TXLO_CTRL()
             End If
-            Return pvt_RSV_TX_LO_CTRL
+            Return CUShort(pvt_RSV_TX_LO_CTRL)
         End Get
 
         Set(ByVal value As UInt16)
@@ -500,7 +500,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TXLO_CTRL()
             End If
-            Return pvt_TXLO_CT_BUF
+            Return CUShort(pvt_TXLO_CT_BUF)
         End Get
 
         Set(ByVal value As UInt16)
@@ -523,7 +523,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TXLO_CTRL()
             End If
-            Return pvt_TXLO_CT_2X
+            Return CUShort(pvt_TXLO_CT_2X)
         End Get
 
         Set(ByVal value As UInt16)
@@ -546,7 +546,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TXLO_CTRL()
             End If
-            Return pvt_TXLO_CT_4X
+            Return CUShort(pvt_TXLO_CT_4X)
         End Get
 
         Set(ByVal value As UInt16)
@@ -569,7 +569,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TXLO_CTRL()
             End If
-            Return pvt_TXLO_BG_PT
+            Return CUShort(pvt_TXLO_BG_PT)
         End Get
 
         Set(ByVal value As UInt16)
@@ -592,7 +592,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TXLO_CTRL()
             End If
-            Return pvt_TXLO_SEL
+            Return CUShort(pvt_TXLO_SEL)
         End Get
 
         Set(ByVal value As UInt16)
@@ -620,7 +620,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TXLO_BIAS()
             End If
-            Return pvt_TXLO_BIAS_BUF
+            Return CUShort(pvt_TXLO_BIAS_BUF)
         End Get
 
         Set(ByVal value As UInt16)
@@ -645,7 +645,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TXLO_BIAS()
             End If
-            Return pvt_TXLO_BIAS_BUF_10G
+            Return CUShort(pvt_TXLO_BIAS_BUF_10G)
         End Get
 
         Set(ByVal value As UInt16)
@@ -671,7 +671,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TXLO_BIAS()
             End If
-            Return pvt_TXLO_BIAS_2X
+            Return CUShort(pvt_TXLO_BIAS_2X)
         End Get
 
         Set(ByVal value As UInt16)
@@ -694,7 +694,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TXLO_BIAS()
             End If
-            Return pvt_TXLO_BIAS_4X
+            Return CUShort(pvt_TXLO_BIAS_4X)
         End Get
 
         Set(ByVal value As UInt16)
@@ -715,7 +715,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_TXLO_SPARE()
             End If
-            Return pvt_RSV_TXLO_SPARE
+            Return CUShort(pvt_RSV_TXLO_SPARE)
         End Get
 
         Set(ByVal value As UInt16)
@@ -742,7 +742,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_VGA_SET()
             End If
-            Return pvt_RXVGA2_CTRL
+            Return CUShort(pvt_RXVGA2_CTRL)
         End Get
 
         Set(ByVal value As UInt16)
@@ -767,7 +767,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_VGA_SET()
             End If
-            Return pvt_RXVGA1_CTRL
+            Return CUShort(pvt_RXVGA1_CTRL)
         End Get
 
         Set(ByVal value As UInt16)
@@ -790,7 +790,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_VGA_SET()
             End If
-            Return pvt_RXVGA2_AUX
+            Return CUShort(pvt_RXVGA2_AUX)
         End Get
 
         Set(ByVal value As UInt16)
@@ -813,7 +813,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_VGA_SET()
             End If
-            Return pvt_RXVGA1_AUX
+            Return CUShort(pvt_RXVGA1_AUX)
         End Get
 
         Set(ByVal value As UInt16)
@@ -838,7 +838,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_VGA_SET()
             End If
-            Return pvt_RXVGA_SW_3P5
+            Return CUShort(pvt_RXVGA_SW_3P5)
         End Get
 
         Set(ByVal value As UInt16)
@@ -864,7 +864,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_VGA_SET()
             End If
-            Return pvt_RXVGA_SW_0P25
+            Return CUShort(pvt_RXVGA_SW_0P25)
         End Get
 
         Set(ByVal value As UInt16)
@@ -893,7 +893,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_FE_SET()
             End If
-            Return pvt_RX_LNA1_CTRL
+            Return CUShort(pvt_RX_LNA1_CTRL)
         End Get
 
         Set(ByVal value As UInt16)
@@ -918,7 +918,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_FE_SET()
             End If
-            Return pvt_RX_LNA2_CTRL
+            Return CUShort(pvt_RX_LNA2_CTRL)
         End Get
 
         Set(ByVal value As UInt16)
@@ -945,7 +945,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_FE_SET()
             End If
-            Return pvt_RXVGA2_BIAS
+            Return CUShort(pvt_RXVGA2_BIAS)
         End Get
 
         Set(ByVal value As UInt16)
@@ -971,7 +971,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_FE_SET()
             End If
-            Return pvt_RXVGA1_BIAS
+            Return CUShort(pvt_RXVGA1_BIAS)
         End Get
 
         Set(ByVal value As UInt16)
@@ -998,7 +998,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_BIAS1()
             End If
-            Return pvt_RXVGA0_BIAS
+            Return CUShort(pvt_RXVGA0_BIAS)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1022,7 +1022,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_BIAS1()
             End If
-            Return pvt_RXVGA_BIAS
+            Return CUShort(pvt_RXVGA_BIAS)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1047,7 +1047,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_BIAS1()
             End If
-            Return pvt_RX_SW_BIAS
+            Return CUShort(pvt_RX_SW_BIAS)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1070,7 +1070,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_BIAS1()
             End If
-            Return pvt_RX_LNA1_BIAS
+            Return CUShort(pvt_RX_LNA1_BIAS)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1097,7 +1097,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_BIAS2()
             End If
-            Return pvt_RX_LNA2_BIAS
+            Return CUShort(pvt_RX_LNA2_BIAS)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1122,7 +1122,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_BIAS2()
             End If
-            Return pvt_RX_MXR_BIAS
+            Return CUShort(pvt_RX_MXR_BIAS)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1145,7 +1145,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_BIAS2()
             End If
-            Return pvt_RX_LODRV_TAIL_IBIAS
+            Return CUShort(pvt_RX_LODRV_TAIL_IBIAS)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1168,7 +1168,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_BIAS2()
             End If
-            Return pvt_RX_LODRV_TAIL_QBIAS
+            Return CUShort(pvt_RX_LODRV_TAIL_QBIAS)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1195,7 +1195,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_PPF()
             End If
-            Return pvt_RX_LNA2_RTUNE
+            Return CUShort(pvt_RX_LNA2_RTUNE)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1219,7 +1219,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_PPF()
             End If
-            Return pvt_RX_LNA1_RTUNE
+            Return CUShort(pvt_RX_LNA1_RTUNE)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1242,7 +1242,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_PPF()
             End If
-            Return pvt_RX_PPF_I
+            Return CUShort(pvt_RX_PPF_I)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1265,7 +1265,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_PPF()
             End If
-            Return pvt_RX_PPF_Q
+            Return CUShort(pvt_RX_PPF_Q)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1292,7 +1292,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_MXR_CAL()
             End If
-            Return pvt_RSV_RX_MXR_CAL
+            Return CUShort(pvt_RSV_RX_MXR_CAL)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1317,7 +1317,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_MXR_CAL()
             End If
-            Return pvt_RX_LNA1_CASC_BIAS
+            Return CUShort(pvt_RX_LNA1_CASC_BIAS)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1340,7 +1340,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_MXR_CAL()
             End If
-            Return pvt_RX_LODRV_CTUNE
+            Return CUShort(pvt_RX_LODRV_CTUNE)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1363,7 +1363,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_MXR_CAL()
             End If
-            Return pvt_RX_MIX_RTUNE_I
+            Return CUShort(pvt_RX_MIX_RTUNE_I)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1386,7 +1386,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_MXR_CAL()
             End If
-            Return pvt_RX_MIX_RTUNE_Q
+            Return CUShort(pvt_RX_MIX_RTUNE_Q)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1413,7 +1413,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_LO_ICAL()
             End If
-            Return pvt_RSV_RX_LO_ICAL
+            Return CUShort(pvt_RSV_RX_LO_ICAL)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1436,7 +1436,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_LO_ICAL()
             End If
-            Return pvt_RX_LNA2_CASC_BIAS
+            Return CUShort(pvt_RX_LNA2_CASC_BIAS)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1459,7 +1459,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_LO_ICAL()
             End If
-            Return pvt_RX_MXR_DIFF_IBIAS
+            Return CUShort(pvt_RX_MXR_DIFF_IBIAS)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1485,7 +1485,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_LO_QCAL()
             End If
-            Return pvt_RSV_RX_LO_QCAL
+            Return CUShort(pvt_RSV_RX_LO_QCAL)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1508,7 +1508,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_LO_QCAL()
             End If
-            Return pvt_RX_MXR_DIFF_QBIAS
+            Return CUShort(pvt_RX_MXR_DIFF_QBIAS)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1535,7 +1535,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_LO_VCM()
             End If
-            Return pvt_RSV_RX_LO_VCM
+            Return CUShort(pvt_RSV_RX_LO_VCM)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1559,7 +1559,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_LO_VCM()
             End If
-            Return pvt_RX_LO_RDAC_ICTRL
+            Return CUShort(pvt_RX_LO_RDAC_ICTRL)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1582,7 +1582,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_LO_VCM()
             End If
-            Return pvt_RX_LO_VCM_CMN
+            Return CUShort(pvt_RX_LO_VCM_CMN)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1605,7 +1605,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_LO_VCM()
             End If
-            Return pvt_RX_LO_VCM_I
+            Return CUShort(pvt_RX_LO_VCM_I)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1628,7 +1628,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_LO_VCM()
             End If
-            Return pvt_RX_LO_VCM_Q
+            Return CUShort(pvt_RX_LO_VCM_Q)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1654,7 +1654,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_SPARE()
             End If
-            Return pvt_RSV_RX_SPARE
+            Return CUShort(pvt_RSV_RX_SPARE)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1677,7 +1677,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RX_SPARE()
             End If
-            Return pvt_RX_CH_BIAS
+            Return CUShort(pvt_RX_CH_BIAS)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1697,7 +1697,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RXLO_CTRL()
             End If
-            Return pvt_RSV_RX_LO_CTRL
+            Return CUShort(pvt_RSV_RX_LO_CTRL)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1722,7 +1722,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RXLO_CTRL()
             End If
-            Return pvt_RXLO_BUF_CT
+            Return CUShort(pvt_RXLO_BUF_CT)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1747,7 +1747,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RXLO_CTRL()
             End If
-            Return pvt_RXLO_CT_2X
+            Return CUShort(pvt_RXLO_CT_2X)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1770,7 +1770,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RXLO_CTRL()
             End If
-            Return pvt_RXLO_CT_4X
+            Return CUShort(pvt_RXLO_CT_4X)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1793,7 +1793,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RXLO_CTRL()
             End If
-            Return pvt_RXLO_BG_PT
+            Return CUShort(pvt_RXLO_BG_PT)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1816,7 +1816,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RXLO_CTRL()
             End If
-            Return pvt_RXLO_SEL
+            Return CUShort(pvt_RXLO_SEL)
         End Get
 
         Set(ByVal value As UInt16)
@@ -1847,7 +1847,7 @@ Partial Public Class f57xx
             If IoInterface.IsOpen Then
                 read_RXLO_BIAS()
             End If
-            Return pvt_RXLO_BIAS_BUF
+            Return CUShort(pvt_RXLO_BIAS_BUF)
         End Get
 
         Set(ByVal value As UInt16)

@@ -40,9 +40,6 @@ Partial Public Class f57xx : Implements INotifyPropertyChanged
     ''' </summary>
     Public DEVICES As DeviceOptions() = New DeviceOptions(4) {}
 
-    ' Package property changed event handling
-    Public Event PropertyChanged As PropertyChangedEventHandler _
-    Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
 #Region "defaults"
 
     ''' <summary>
@@ -69,10 +66,6 @@ Partial Public Class f57xx : Implements INotifyPropertyChanged
     ''' &amp;H01. The idle value above is a literal that agrees with these positions. It does not
     ''' follow them if they change, so it must be recomputed when a pin moves.
     ''' </summary>
-    Private VEFUSE_GPIO_BIT_NUMBER As Integer = 6
-    Private TRX_GPIO_BIT_NUMBER As Integer = 4
-    Private STANDBY_GPIO_BIT_NUMBER As Integer = 2
-    Private RESET_GPIO_BIT_NUMBER As Integer = 0
 #Region "dll specific variables"
     '****************************************************
     ' Dll-specific variables:
@@ -680,14 +673,6 @@ Partial Public Class f57xx : Implements INotifyPropertyChanged
 
 #End Region
 #Region "Regster addresses in array for bulk read and write"
-    Public chipAddress As Byte = 0
-    Public chipSelect As FtdiMpsseSpi.ChipSelect = FtdiMpsseSpi.ChipSelect.Cs0
-    Public EnableSpiDelay As Boolean = True
-    ''' <summary>
-    ''' This is a Decimal, so a fractional value such as 2.5 is stored exactly. Its name gives the
-    ''' unit as milliseconds.
-    ''' </summary>
-    Public SpiDelayMs As Decimal = 20
 #End Region
     ''' <summary>
     ''' Each entry is one of the _REG_..._ADDR field names without its leading underscore, in the
@@ -1002,5 +987,4 @@ Partial Public Class f57xx : Implements INotifyPropertyChanged
 "RSV_RX_LO_SPARE"}
 
 #End Region
-    Public IsOpen As Boolean = False
 End Class

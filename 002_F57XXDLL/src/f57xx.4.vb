@@ -500,7 +500,7 @@ Partial Public Class f57xx
 
                 'ID_REVISION(15 downto 4) & ID_FREQ(3 downto 2) & ID_MAJOR_REV(1) & ID_MINOR_REV(0);
                 Dim upperChipMajorRev As UInt16 = ID_FREQ
-                Dim upperChipMetalRev As UInt16 = pvt_ID_MAJOR_REV 'Metal Revision
+                Dim upperChipMetalRev As UInt16 = CUShort(pvt_ID_MAJOR_REV) 'Metal Revision
 
                 ' A match needs ID_FREQ, the major revision and the metal revision to agree with
                 ' one DEVICES entry. No match and any exception both give UNKNOWN, so UNKNOWN does

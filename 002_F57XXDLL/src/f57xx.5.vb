@@ -53,8 +53,6 @@ Partial Public Class f57xx
 
 
     'Notify
-    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler _
-       Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
 
     ''' <summary>
     ''' With no argument, CallerMemberName supplies the calling member's name. The setters here pass

@@ -99,7 +99,7 @@ Partial Public Class f57xx : Implements INotifyPropertyChanged
         ' LO_EN 8, RX_EN 9, TX_EN 10, SCAN_MODE 11. The masked fields never overlap, so + acts
         ' like Or and the word never goes past 12 bits. The trailing + &H0 sets no bits. Example:
         ' BIAS_EN=1, PTADJ=5, TX_EN=1, rest 0 gives 1 + 40 + 1024 = &H429.
-        Dim tmp As UInt32 = ((CUInt(BIAS_EN_Field.GetValue(Me)) And &H1) << 0) + ((CUInt(LO_EN_Field.GetValue(Me)) And &H1) << 8) + ((CUInt(PTADJ_Field.GetValue(Me)) And &H7) << 3) + ((CUInt(PTAT_STATE_Field.GetValue(Me)) And &H1) << 2) + ((CUInt(RSV_CFG_Field.GetValue(Me)) And &H3) << 6) + ((CUInt(RX_EN_Field.GetValue(Me)) And &H1) << 9) + ((CUInt(SCAN_MODE_Field.GetValue(Me)) And &H1) << 11) + ((CUInt(TX_EN_Field.GetValue(Me)) And &H1) << 10) + ((CUInt(VBG_SEL_Field.GetValue(Me)) And &H1) << 1) + &H0
+        Dim tmp As UInt32 = CUInt(((CUInt(BIAS_EN_Field.GetValue(Me)) And &H1) << 0) + ((CUInt(LO_EN_Field.GetValue(Me)) And &H1) << 8) + ((CUInt(PTADJ_Field.GetValue(Me)) And &H7) << 3) + ((CUInt(PTAT_STATE_Field.GetValue(Me)) And &H1) << 2) + ((CUInt(RSV_CFG_Field.GetValue(Me)) And &H3) << 6) + ((CUInt(RX_EN_Field.GetValue(Me)) And &H1) << 9) + ((CUInt(SCAN_MODE_Field.GetValue(Me)) And &H1) << 11) + ((CUInt(TX_EN_Field.GetValue(Me)) And &H1) << 10) + ((CUInt(VBG_SEL_Field.GetValue(Me)) And &H1) << 1) + &H0)
         ' The write happens only after every field has been read and listed. If writeRegister
         ' throws, the caller gets no list.
         writeRegister(CUInt(REGISTER), tmp)
@@ -167,7 +167,7 @@ Partial Public Class f57xx : Implements INotifyPropertyChanged
         ' Bit layout: OTP_EN 0, OTP_READ 1, OTP_CUR 2-3, OTP_POR 4, OTP_PROG 5, OTP_ADDRESS 6-9,
         ' RSV_OTP_CTRL 10-11. Example: OTP_ADDRESS=3, OTP_READ=1, OTP_EN=1 gives 192 + 2 + 1 =
         ' &HC3.
-        Dim tmp As UInt32 = ((CUInt(OTP_ADDRESS_Field.GetValue(Me)) And &HF) << 6) + ((CUInt(OTP_CUR_Field.GetValue(Me)) And &H3) << 2) + ((CUInt(OTP_EN_Field.GetValue(Me)) And &H1) << 0) + ((CUInt(OTP_POR_Field.GetValue(Me)) And &H1) << 4) + ((CUInt(OTP_PROG_Field.GetValue(Me)) And &H1) << 5) + ((CUInt(OTP_READ_Field.GetValue(Me)) And &H1) << 1) + ((CUInt(RSV_OTP_CTRL_Field.GetValue(Me)) And &H3) << 10) + &H0
+        Dim tmp As UInt32 = CUInt(((CUInt(OTP_ADDRESS_Field.GetValue(Me)) And &HF) << 6) + ((CUInt(OTP_CUR_Field.GetValue(Me)) And &H3) << 2) + ((CUInt(OTP_EN_Field.GetValue(Me)) And &H1) << 0) + ((CUInt(OTP_POR_Field.GetValue(Me)) And &H1) << 4) + ((CUInt(OTP_PROG_Field.GetValue(Me)) And &H1) << 5) + ((CUInt(OTP_READ_Field.GetValue(Me)) And &H1) << 1) + ((CUInt(RSV_OTP_CTRL_Field.GetValue(Me)) And &H3) << 10) + &H0)
         writeRegister(CUInt(REGISTER), tmp)
         Return tmp_list
     End Function
@@ -195,7 +195,7 @@ Partial Public Class f57xx : Implements INotifyPropertyChanged
 
         ' The data takes the whole 12-bit word, and higher bits are dropped. For example, &H1234
         ' is written as &H234.
-        Dim tmp As UInt32 = ((CUInt(DATA_OTP_Field.GetValue(Me)) And &HFFF) << 0) + &H0
+        Dim tmp As UInt32 = CUInt(((CUInt(DATA_OTP_Field.GetValue(Me)) And &HFFF) << 0) + &H0)
         writeRegister(CUInt(REGISTER), tmp)
         Return tmp_list
     End Function
@@ -225,7 +225,7 @@ Partial Public Class f57xx : Implements INotifyPropertyChanged
 
         ' OTP_PROG_DATA fills bits 0-7 and RSV_PROG fills bits 8-11. Example: data &HA5 with
         ' RSV_PROG 3 gives &H3A5.
-        Dim tmp As UInt32 = ((CUInt(OTP_PROG_DATA_Field.GetValue(Me)) And &HFF) << 0) + ((CUInt(RSV_PROG_Field.GetValue(Me)) And &HF) << 8) + &H0
+        Dim tmp As UInt32 = CUInt(((CUInt(OTP_PROG_DATA_Field.GetValue(Me)) And &HFF) << 0) + ((CUInt(RSV_PROG_Field.GetValue(Me)) And &HF) << 8) + &H0)
         writeRegister(CUInt(REGISTER), tmp)
         Return tmp_list
     End Function
@@ -269,7 +269,7 @@ Partial Public Class f57xx : Implements INotifyPropertyChanged
 
         ' Bit layout: PCM_START 0, PCM_CH_SEL 1-2, PCM_CLK_DIV 3-6, RSV_PCM_CTRL 7-11. Example:
         ' START=1, CH_SEL=2, CLK_DIV=4 gives 1 + 4 + 32 = &H25.
-        Dim tmp As UInt32 = ((CUInt(PCM_CH_SEL_Field.GetValue(Me)) And &H3) << 1) + ((CUInt(PCM_CLK_DIV_Field.GetValue(Me)) And &HF) << 3) + ((CUInt(PCM_START_Field.GetValue(Me)) And &H1) << 0) + ((CUInt(RSV_PCM_CTRL_Field.GetValue(Me)) And &H1F) << 7) + &H0
+        Dim tmp As UInt32 = CUInt(((CUInt(PCM_CH_SEL_Field.GetValue(Me)) And &H3) << 1) + ((CUInt(PCM_CLK_DIV_Field.GetValue(Me)) And &HF) << 3) + ((CUInt(PCM_START_Field.GetValue(Me)) And &H1) << 0) + ((CUInt(RSV_PCM_CTRL_Field.GetValue(Me)) And &H1F) << 7) + &H0)
         writeRegister(CUInt(REGISTER), tmp)
         Return tmp_list
     End Function
@@ -313,7 +313,7 @@ Partial Public Class f57xx : Implements INotifyPropertyChanged
 
         ' Bit layout: RXLO_BIAS_4X 0-2, RXLO_BIAS_2X 3-5, RXLO_BIAS_BUF_10G 6-8, RXLO_BIAS_BUF
         ' 9-11. Each is a 3-bit code from 0 to 7. Example: 4X=7, BUF=1 gives 7 + 512 = &H207.
-        Dim tmp As UInt32 = ((CUInt(RXLO_BIAS_2X_Field.GetValue(Me)) And &H7) << 3) + ((CUInt(RXLO_BIAS_4X_Field.GetValue(Me)) And &H7) << 0) + ((CUInt(RXLO_BIAS_BUF_Field.GetValue(Me)) And &H7) << 9) + ((CUInt(RXLO_BIAS_BUF_10G_Field.GetValue(Me)) And &H7) << 6) + &H0
+        Dim tmp As UInt32 = CUInt(((CUInt(RXLO_BIAS_2X_Field.GetValue(Me)) And &H7) << 3) + ((CUInt(RXLO_BIAS_4X_Field.GetValue(Me)) And &H7) << 0) + ((CUInt(RXLO_BIAS_BUF_Field.GetValue(Me)) And &H7) << 9) + ((CUInt(RXLO_BIAS_BUF_10G_Field.GetValue(Me)) And &H7) << 6) + &H0)
         writeRegister(CUInt(REGISTER), tmp)
         Return tmp_list
     End Function
@@ -371,7 +371,7 @@ Partial Public Class f57xx : Implements INotifyPropertyChanged
 
         ' Bit layout: RXLO_SEL 0, RXLO_BG_PT 1, RXLO_CT_4X 2-4, RXLO_CT_2X 5-7, RXLO_BUF_CT 8-10,
         ' RSV_RX_LO_CTRL 11. Example: SEL=1, CT_4X=3, BUF_CT=2 gives 1 + 12 + 512 = &H20D.
-        Dim tmp As UInt32 = ((CUInt(RSV_RX_LO_CTRL_Field.GetValue(Me)) And &H1) << 11) + ((CUInt(RXLO_BG_PT_Field.GetValue(Me)) And &H1) << 1) + ((CUInt(RXLO_BUF_CT_Field.GetValue(Me)) And &H7) << 8) + ((CUInt(RXLO_CT_2X_Field.GetValue(Me)) And &H7) << 5) + ((CUInt(RXLO_CT_4X_Field.GetValue(Me)) And &H7) << 2) + ((CUInt(RXLO_SEL_Field.GetValue(Me)) And &H1) << 0) + &H0
+        Dim tmp As UInt32 = CUInt(((CUInt(RSV_RX_LO_CTRL_Field.GetValue(Me)) And &H1) << 11) + ((CUInt(RXLO_BG_PT_Field.GetValue(Me)) And &H1) << 1) + ((CUInt(RXLO_BUF_CT_Field.GetValue(Me)) And &H7) << 8) + ((CUInt(RXLO_CT_2X_Field.GetValue(Me)) And &H7) << 5) + ((CUInt(RXLO_CT_4X_Field.GetValue(Me)) And &H7) << 2) + ((CUInt(RXLO_SEL_Field.GetValue(Me)) And &H1) << 0) + &H0)
         writeRegister(CUInt(REGISTER), tmp)
         Return tmp_list
     End Function
@@ -394,7 +394,7 @@ Partial Public Class f57xx : Implements INotifyPropertyChanged
 
         ' The spare field takes all 12 bits. A value above &HFFF loses its upper bits in the word
         ' but not in the list.
-        Dim tmp As UInt32 = ((CUInt(RSV_RX_LO_SPARE_Field.GetValue(Me)) And &HFFF) << 0) + &H0
+        Dim tmp As UInt32 = CUInt(((CUInt(RSV_RX_LO_SPARE_Field.GetValue(Me)) And &HFFF) << 0) + &H0)
         writeRegister(CUInt(REGISTER), tmp)
         Return tmp_list
     End Function
@@ -438,7 +438,7 @@ Partial Public Class f57xx : Implements INotifyPropertyChanged
 
         ' Bit layout: RX_LNA1_BIAS 0-2, RX_SW_BIAS 3-5, RXVGA_BIAS 6-8, RXVGA0_BIAS 9-11. Example:
         ' LNA1=2, VGA0=4 gives 2 + 2048 = &H802.
-        Dim tmp As UInt32 = ((CUInt(RXVGA0_BIAS_Field.GetValue(Me)) And &H7) << 9) + ((CUInt(RXVGA_BIAS_Field.GetValue(Me)) And &H7) << 6) + ((CUInt(RX_LNA1_BIAS_Field.GetValue(Me)) And &H7) << 0) + ((CUInt(RX_SW_BIAS_Field.GetValue(Me)) And &H7) << 3) + &H0
+        Dim tmp As UInt32 = CUInt(((CUInt(RXVGA0_BIAS_Field.GetValue(Me)) And &H7) << 9) + ((CUInt(RXVGA_BIAS_Field.GetValue(Me)) And &H7) << 6) + ((CUInt(RX_LNA1_BIAS_Field.GetValue(Me)) And &H7) << 0) + ((CUInt(RX_SW_BIAS_Field.GetValue(Me)) And &H7) << 3) + &H0)
         writeRegister(CUInt(REGISTER), tmp)
         Return tmp_list
     End Function

@@ -162,18 +162,18 @@ Partial Public Class f57xx
     ''' The GPIO bit numbers are fields, not constants, so they can change at run time. Each one is
     ''' paired with a fixed default level below.
     ''' </summary>
-    Private _VEFUSE_GPIO_BIT_NUMBER As Byte  'GPIOH5- Chose to control EN_VDL2D from this bit
+    Private _VEFUSE_GPIO_BIT_NUMBER As Byte = 6 'GPIOH5- Chose to control EN_VDL2D from this bit
     Private Const GPIO_VEFUSE_DEFAULT As Byte = 1 'OUTPUT EN_VDL2D high by default return high
 
 
-    Private _TRX_GPIO_BIT_NUMBER As Byte 'GPIOH4 
+    Private _TRX_GPIO_BIT_NUMBER As Byte = 4 'GPIOH4 
     Private Const GPIO_TRX_DEFAULT As Byte = 0 'OUTPUT TRX_SW_CTRL High enable switch to TX Pin
 
 
-    Private _STANDBY_GPIO_BIT_NUMBER As Byte    'GPIOH7- Use the GPIO to control STANDBY in FTDI GPIO BCBUS N4
+    Private _STANDBY_GPIO_BIT_NUMBER As Byte = 2 'GPIOH7- Use the GPIO to control STANDBY in FTDI GPIO BCBUS N4
     Private Const GPIO_STANDBY_DEFAULT As Byte = 1 'OUTPUT STANDBY  High by default to take device out of standby (Normal Operation )
 
-    Private _RESET_GPIO_BIT_NUMBER As Byte  'GPIOH6- Chose to control RESET from this bit
+    Private _RESET_GPIO_BIT_NUMBER As Byte = 0 'GPIOH6- Chose to control RESET from this bit
     Private Const GPIO_RESET_DEFAULT As Byte = 0 'OUTPUT RESETB low default to put device in reset
 
 
@@ -227,22 +227,22 @@ Partial Public Class f57xx
     ''' <summary>
     ''' One board configuration per interface, kept in the same order as the two interfaces above.
     ''' </summary>
-    Private IoConfiguration As MilaTia.FTDI_BOARD_CONFIGURATION
-    Private IoLevelShifterConfiguration As MilaTia.FTDI_BOARD_CONFIGURATION
+    Private IoConfiguration As IDTftdi.FTDI_BOARD_CONFIGURATION
+    Private IoLevelShifterConfiguration As IDTftdi.FTDI_BOARD_CONFIGURATION
 
     Private _chipAddress As Byte
     ''' <summary>
     ''' Kept alongside _chipAddress, so the select line and the chip address can be set separately.
     ''' </summary>
-    Private _chipSelect As FtdiMpsseSpi.ChipSelect
+    Private _chipSelect As FtdiMpsseSpi.ChipSelect = FtdiMpsseSpi.ChipSelect.Cs0
 
     ''' <summary>
     ''' The delay is only applied when this flag is set. _SpiDelayMs holds its length in
     ''' milliseconds as a Decimal, so fractional values are kept.
     ''' </summary>
-    Private _EnableSpiDelay As Boolean
+    Private _EnableSpiDelay As Boolean = True
 
-    Private _SpiDelayMs As Decimal
+    Private _SpiDelayMs As Decimal = 20
 
     ''' <summary>
     ''' PropertyChanged is the INotifyPropertyChanged member. The four register events below report
