@@ -43,8 +43,8 @@ Partial Class Form1
     Friend WithEvents nudRxLoCTune2xDoubler As NumericUpDown
     Friend WithEvents nudRxLoCTune4xDoubler As NumericUpDown
     Friend WithEvents nudRxLoCTuneDriver As NumericUpDown
-    Friend WithEvents trkRxMixerDiffBiasI As telvaTixRackBar
-    Friend WithEvents trkRxMixerDiffBiasQ As telvaTixRackBar
+    Friend WithEvents trkRxMixerDiffBiasI As idtGTRackBar
+    Friend WithEvents trkRxMixerDiffBiasQ As idtGTRackBar
     Friend WithEvents Label384 As System.Windows.Forms.Label
     Friend WithEvents Label385 As System.Windows.Forms.Label
     Friend WithEvents Label386 As System.Windows.Forms.Label

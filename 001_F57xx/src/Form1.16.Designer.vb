@@ -39,7 +39,7 @@ Partial Class Form1
     Friend WithEvents nudSramEditVga2Bias As NumericUpDown
     Friend WithEvents nudSramEditVga1Bias As NumericUpDown
     Friend WithEvents TableLayoutPanel26 As TableLayoutPanel
-    Friend WithEvents trkSramEditLutIndex As calneTia
+    Friend WithEvents trkSramEditLutIndex As idtGTRackBar
     Friend WithEvents Panel1 As Panel
     Friend WithEvents rbSramEditReceive As RadioButton
     Friend WithEvents rbSramEditTransmit As RadioButton

@@ -16,7 +16,7 @@ Partial Class Form1
     Friend WithEvents nudDirectVga1Bias As NumericUpDown
     Friend WithEvents lblDirectTxRx As Label
     Friend WithEvents TableLayoutPanel31 As TableLayoutPanel
-    Friend WithEvents trkRegisterLutIndex As telvaTixRackBar
+    Friend WithEvents trkRegisterLutIndex As idtGTRackBar
     Friend WithEvents Label403 As Label
 
     Private Structure biasSettings

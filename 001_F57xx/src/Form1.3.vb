@@ -352,7 +352,7 @@ Partial Public Class Form1
     ''' selected, and either the form is displayed or the caller passes the override. Otherwise
     ''' nothing happens, including to the auto-close timer.
     ''' </summary>
-    Public Sub OpenBoard(Optional ByRef overrideGuiDisplayed As Boolean = False)
+    Public Function OpenBoard(Optional ByRef overrideGuiDisplayed As Boolean = False) As Boolean
         If (GUI_DISPLAYED AndAlso cbAdapterSerialNumbers.SelectedIndex > -1 AndAlso String.Compare(cbAdapterSerialNumbers.Items(cbAdapterSerialNumbers.SelectedIndex).ToString(), "NONE", True) <> 0) _
                 Or (overrideGuiDisplayed AndAlso cbAdapterSerialNumbers.SelectedIndex > -1 AndAlso String.Compare(cbAdapterSerialNumbers.Items(cbAdapterSerialNumbers.SelectedIndex).ToString(), "NONE", True) <> 0) Then
             ' Auto-close is held off while opening, so a tick cannot close the board halfway
@@ -409,7 +409,8 @@ Partial Public Class Form1
             End If
             tmrAutoClose.Enabled = True
         End If
-    End Sub
+        Return dut.IsOpen
+    End Function
 
     ''' <summary>
     ''' Sends the last slider value after the delay. SEND_SLIDER_DATA is True only during this one

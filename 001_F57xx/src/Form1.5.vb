@@ -92,7 +92,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the checkbox versions, copying Value to trackbar mirrors.
     ''' </summary>
-    Private Sub updateDuplicateTrackbars(ByRef senderControl As zalnoriaGTRackBar,
+    Private Sub updateDuplicateTrackbars(ByRef senderControl As idtGTRackBar,
                                          ByRef controlList As List(Of String),
                                          Optional ByRef updateOnlyChildControlValues As Boolean = True)
 
@@ -103,13 +103,13 @@ Partial Public Class Form1
         Me.SuspendLayout()
         senderControl.SuspendLayout()
         For Each ctrlName As String In controlList 'Find the controls matching each of the names in the list
-            CType(Me.Controls.Find(ctrlName, True)(0), zalnoriaGTRackBar).SuspendLayout()
+            CType(Me.Controls.Find(ctrlName, True)(0), idtGTRackBar).SuspendLayout()
         Next
         For Each ctrlName As String In controlList 'Find the controls matching each of the names in the list
-            CType(Me.Controls.Find(ctrlName, True)(0), zalnoriaGTRackBar).Value = senderControl.Value
+            CType(Me.Controls.Find(ctrlName, True)(0), idtGTRackBar).Value = senderControl.Value
         Next
         For Each ctrlName As String In controlList 'Find the controls matching each of the names in the list
-            CType(Me.Controls.Find(ctrlName, True)(0), zalnoriaGTRackBar).ResumeLayout(False)
+            CType(Me.Controls.Find(ctrlName, True)(0), idtGTRackBar).ResumeLayout(False)
         Next
         senderControl.ResumeLayout(False)
         Me.ResumeLayout(True)
@@ -209,7 +209,7 @@ Partial Public Class Form1
                 Select Case relatedControl.GetType
 
                     Case TRACKBAR_TYPE
-                        CType(relatedControl, zalnoriaGTRackBar).Value = newValue
+                        CType(relatedControl, idtGTRackBar).Value = newValue
                         ' Trackbars and numeric up-downs take only the first field in the list;
                         ' checkbox cases do not leave the loop, so every field is read and the
                         ' last one decides the checked state.
@@ -350,7 +350,7 @@ Partial Public Class Form1
                     Select Case relatedControl.GetType
 
                         Case TRACKBAR_TYPE
-                            CType(relatedControl, zalnoriaGTRackBar).Value = newValue
+                            CType(relatedControl, idtGTRackBar).Value = newValue
                         Case NUMERIC_UPDOWN_TYPE
                             CType(relatedControl, NumericUpDown).Value = CDec(newValue)
                         Case CHECKBOX_TYPE
@@ -434,7 +434,7 @@ Partial Public Class Form1
                 Select Case relatedControl.GetType
 
                     Case TRACKBAR_TYPE
-                        newValue = CType(relatedControl, zalnoriaGTRackBar).Value
+                        newValue = CType(relatedControl, idtGTRackBar).Value
 
                     Case NUMERIC_UPDOWN_TYPE
                         ' Convert.ToUInt16 rounds a fractional value to the nearest even integer

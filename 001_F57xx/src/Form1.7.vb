@@ -259,10 +259,10 @@ Partial Public Class Form1
                     ' The direction comes from the cached table's front-end entry, not from the
                     ' device. An isRx of 0 means transmit and any other value means receive.
                     If gainLut.GetLookupTableFeEntry(CType(trkGainLutIndex.Value, Byte)).isRx = 0 Then
-                        txRX = LUT_TXRX.TRANSMIT
+                        txRX = LUT_TXRX.Tx
                         lblLutEntryTxRx.Text = "TRANSMIT"
                     Else
-                        txRX = LUT_TXRX.RECEIVE
+                        txRX = LUT_TXRX.Rx
                         lblLutEntryTxRx.Text = "RECEIVE"
                     End If
                     ' If no address is selected, Items(-1) throws, and the Catch reports it as a
@@ -271,10 +271,10 @@ Partial Public Class Form1
                     ' A local write targets the selected chip address. A global write sends no
                     ' address.
                     If rbGainLutLocal.Checked Then
-                        dut.writeGainLutMode1IndexLocal(sramAddress, chipAddress, txRX, LUT_LATCH_ENABLE.LATCH_ENABLE)
+                        dut.writeGainLutMode1IndexLocal(sramAddress, chipAddress, txRX, LUT_LATCH_ENABLE.LUT_LATCH_ENABLE_EN)
                         logBitFieldObj.SetFastBeamLocalLogEntry(logWindow.readWriteEnum.WRITE, chipAddress, sramAddress)
                     Else
-                        dut.writeGainLutMode1IndexGlobal(sramAddress, txRX, LUT_LATCH_ENABLE.LATCH_ENABLE)
+                        dut.writeGainLutMode1IndexGlobal(sramAddress, txRX, LUT_LATCH_ENABLE.LUT_LATCH_ENABLE_EN)
                         logBitFieldObj.SetFastBeamGlobalLogEntry(logWindow.readWriteEnum.WRITE, sramAddress)
                     End If
 

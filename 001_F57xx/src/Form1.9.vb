@@ -89,7 +89,7 @@ Partial Public Class Form1
     Private Sub btnReadRegister_Click(sender As Object, e As EventArgs) Handles btnReadRegister.Click
         Dim regValueToRead As UInt32
         OpenBoard(False)
-        regValueToRead = dut.readRegister(nudRegAddr.Value, True)
+        regValueToRead = dut.readRegister(CUInt(nudRegAddr.Value), True)
         ' A read value outside the control's Minimum..Maximum makes this assignment throw.
         nudRegValue.Value = regValueToRead
 
