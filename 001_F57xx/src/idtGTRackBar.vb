@@ -166,7 +166,7 @@ Public Class idtGTRackBar
             Return valueBox.Name
         End Get
         Set(value As String)
-            valueBox.Name = value
+            valueBox.Name = If(value, String.Empty) ' Mono keeps Nothing, where .NET reads it back as ""
         End Set
     End Property
 
