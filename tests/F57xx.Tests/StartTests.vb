@@ -1,0 +1,28 @@
+Public Class StartTests
+    <Fact>
+    Public Sub Form1StartsWiresItsControlsAndOpensTheBoard()
+        Dim form As F57xx.Form1 = StartForm("START1")
+        Try
+            Assert.True(Dut(form).IsOpen)
+            Assert.Equal("START1", form.cbAdapterSerialNumbers.Text)
+            Assert.Equal("USB interface board connected.", form.toolStrLblConnectionStatus.Text)
+            ' A wired control writes its field to the chip.
+            form.chkTxEn.Checked = Not form.chkTxEn.Checked
+            Pump()
+            Assert.Equal(If(form.chkTxEn.Checked, 1US, 0US), Dut(form).TX_EN)
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub WithoutABoardTheFormAsksForOne()
+        Dim form As F57xx.Form1 = StartForm(Nothing)
+        Try
+            Assert.False(Dut(form).IsOpen)
+            Assert.Equal("Please connect USB interface board.", form.toolStrLblConnectionStatus.Text)
+        Finally
+            form.Close()
+        End Try
+    End Sub
+End Class
