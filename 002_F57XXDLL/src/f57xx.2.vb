@@ -61,11 +61,6 @@ Partial Public Class f57xx : Implements INotifyPropertyChanged
     Private _DEFAULT_FT_MPSSE_LEV_SHIFT_HIGH_BUS_IDLE_VALUE As UInteger = &HFF
     Private _DEFAULT_FT_MPSSE_LEV_SHIFT_HIGH_BUS_IDLE_DIR As UInteger = &HFF
 #End Region
-    ''' <summary>
-    ''' Bit positions on the high MPSSE byte, where bit 6 is mask &amp;H40 and bit 0 is mask
-    ''' &amp;H01. The idle value above is a literal that agrees with these positions. It does not
-    ''' follow them if they change, so it must be recomputed when a pin moves.
-    ''' </summary>
 #Region "dll specific variables"
     '****************************************************
     ' Dll-specific variables:

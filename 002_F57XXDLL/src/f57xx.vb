@@ -161,6 +161,9 @@ Partial Public Class f57xx
     ''' <summary>
     ''' The GPIO bit numbers are fields, not constants, so they can change at run time. Each one is
     ''' paired with a fixed default level below.
+    ''' Bit positions on the high MPSSE byte, where bit 6 is mask &amp;H40 and bit 0 is mask
+    ''' &amp;H01. The idle value &amp;H44 is a literal that agrees with these positions. It does
+    ''' not follow them if they change, so it must be recomputed when a pin moves.
     ''' </summary>
     Private _VEFUSE_GPIO_BIT_NUMBER As Byte = 6 'GPIOH5- Chose to control EN_VDL2D from this bit
     Private Const GPIO_VEFUSE_DEFAULT As Byte = 1 'OUTPUT EN_VDL2D high by default return high
