@@ -131,9 +131,11 @@ Partial Public Class Form1
         ' load fails.
         gainLutOpenPath = Path.GetDirectoryName(filename)
         Try
-            ' The assignment happens only after the constructor returns, so on failure gainLut
-            ' keeps the previously loaded table.
-            gainLut = New f57xx_GainLut(filename, Me)
+            ' A bad file is reported by the table itself and leaves it without a file name; only
+            ' a table that loaded replaces gainLut, so on failure the previous table is kept.
+            Dim loadedGainLut As New f57xx_GainLut(filename, Me)
+            If loadedGainLut.lutFileName = "" Then Return
+            gainLut = loadedGainLut
             Using New CenteredMessageBox(Me)
                 MessageBox.Show("Gain lookup table loaded successfully.", "Gain lookup table load completed", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End Using

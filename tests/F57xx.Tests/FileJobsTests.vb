@@ -388,10 +388,10 @@ Public Class FileJobsTests
 
             said = Answer(Sub() form.OpenGainLutMenuItem.PerformClick(), shortFile)
             Assert.Contains(said, Function(s) s.StartsWith("Exception in loading gain lookup table on line number 131.") AndAlso s.Contains("Incorrect number of rows."))
+            Assert.DoesNotContain(said, Function(s) s.Contains("loaded successfully"))
+            Assert.Equal(goodFile, GainLut(form).lutFileName)
 
             ' Job 22: Control > Program Gain Lookup Table writes the loaded table to the chip.
-            said = Answer(Sub() form.OpenGainLutMenuItem.PerformClick(), goodFile)
-            Assert.Equal(goodFile, GainLut(form).lutFileName)
             form.ProgramGainLutToolStripMenuItem.PerformClick()
             Pump()
             Assert.Equal("Gain LUT Data Programmed!", form.ToolStripSentLabel.Text)
