@@ -22,18 +22,19 @@ Partial Public Class f57xx
 
     ''' <summary>
     ''' The property setters pass a UInt16 here, so any nonzero value arrives as True and drives the
-    ''' line high; only zero drives it low.
+    ''' line high; only zero drives it low. The state is taken ByVal: ByRef would copy True
+    ''' back into the caller's UInt16 as 65535, and the setter's Byte cache then overflows.
     ''' </summary>
-    Public Sub setStandbyLine(ByRef state As Boolean)
+    Public Sub setStandbyLine(ByVal state As Boolean)
         IoInterface.SetPortCHighByteBitValue(state, STANDBY_GPIO_BIT_NUMBER)
         pvt_STANDBY_GPIO = state
     End Sub
-    Public Sub setTRXLine(ByRef state As Boolean)
+    Public Sub setTRXLine(ByVal state As Boolean)
         IoInterface.SetPortCHighByteBitValue(state, TRX_GPIO_BIT_NUMBER)
         pvt_TRX_GPIO = state
     End Sub
 
-    Public Sub setVefulseLine(ByRef state As Boolean)
+    Public Sub setVefulseLine(ByVal state As Boolean)
         IoInterface.SetPortCHighByteBitValue(state, VEFUSE_GPIO_BIT_NUMBER)
         pvt_VEFUSE_GPIO = state
     End Sub
