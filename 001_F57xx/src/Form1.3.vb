@@ -320,6 +320,14 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
         dut = New F57XX_DLL.f57xx
+        ' The new device keeps the selected chip address and reports to the handlers Form1_Load
+        ' wired to the first one, so the logs and the controls go on following it.
+        dut.chipAddress = Convert.ToByte(cbChipAddress.Items(cbChipAddress.SelectedIndex))
+        AddHandler dut.RegisterWritten, AddressOf dutClass_registerWritten
+        AddHandler dut.RegisterRead, AddressOf dutClass_registerRead
+        AddHandler dut.RegisterWriteError, AddressOf dutClass_registerWriteError
+        AddHandler dut.RegisterReadError, AddressOf dutClass_registerReadError
+        AddHandler dut.PropertyChanged, AddressOf dutClass_ValueChanged
         ' Verify-every-write is switched off both in the menu and on the new device, so the two
         ' agree.
         VerifyEveryWriteToolStripMenuItem.Checked = False

@@ -205,6 +205,7 @@ Public Class ChipJobsTests
         Dim form As F57xx.Form1 = StartForm("JOB16")
         Try
             form.chkEnableBitFieldLog.Checked = True
+            form.chkEnableRegLog.Checked = True
             form.VerifyEveryWriteToolStripMenuItem.PerformClick()
             Assert.True(form.VerifyEveryWriteToolStripMenuItem.Checked)
             Dim verifyingDut As F57XX_DLL.f57xx = Dut(form)
@@ -221,6 +222,9 @@ Public Class ChipJobsTests
             Assert.NotSame(verifyingDut, Dut(form))
             Assert.False(Dut(form).READBACK_EVERY_WRITE)
             Assert.False(form.VerifyEveryWriteToolStripMenuItem.Checked)
+            ' The new driver keeps the selected address, and its writes reach the register log.
+            Assert.Equal(CByte(3), Dut(form).chipAddress)
+            Assert.Contains("Chip 3  WRITE", form.txtRegisterLog.Text)
         Finally
             form.Close()
         End Try
