@@ -324,6 +324,9 @@ Partial Public Class Form1
         ' agree.
         VerifyEveryWriteToolStripMenuItem.Checked = False
         dut.READBACK_EVERY_WRITE = False
+        ' The SPI readback delay is taken from its controls, as their change handlers would.
+        dut.EnableSpiDelay = chkEnableDelay.Checked
+        dut.SpiDelayMs = nudSpiDelay.Value
         Try
             ' This throws when no chip type is selected. The failure is ignored and the new device
             ' keeps whatever type it starts with.
