@@ -233,6 +233,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub trkGainLutIndex_ValueChanged(sender As Object, e As EventArgs) Handles trkGainLutIndex.ValueChanged
+        ' The controls show the table's entry for the new index, as on the other LUT pages.
+        updateGainSelectionGainLutTable()
         ' Programmatic changes during startup, or while CONTROL_CHANGED_VALUE is set, must not
         ' trigger a hardware write.
         If GUI_DISPLAYED And Not GUI_STARTING_UP And Not CONTROL_CHANGED_VALUE Then

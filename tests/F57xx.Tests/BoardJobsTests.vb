@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The board jobs of Form1 from the program's start, on the board stand-in: the board scan and
 ''' open, the idle auto-close, the choice of board, chip address, SPI clocks and device type, and
@@ -66,49 +64,6 @@ Public Class BoardJobsTests
         Dim boxes As List(Of String) = AnswerMessageBoxes(action)
         Assert.True(boxes.Count = 0, "Unexpected message box: " & String.Join(vbLf & "---" & vbLf, boxes))
     End Sub
-
-    ''' <summary>
-    ''' Answers the message boxes that action opens, one after another, with the given buttons
-    ''' (OK for any beyond them), and returns the text of each, caption last.
-    ''' </summary>
-    Private Shared Function AnswerMessageBoxes(action As Action, ParamArray answers As DialogResult()) As List(Of String)
-        Dim texts As New List(Of String)
-        Dim answered As New List(Of Form)(Application.OpenForms.Cast(Of Form))
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       If answered.Contains(f) OrElse Not f.Modal Then Continue For
-                                       answered.Add(f)
-                                       texts.Add(MessageText(f))
-                                       f.DialogResult = If(texts.Count <= answers.Length, answers(texts.Count - 1), DialogResult.OK)
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
-            action()
-        Finally
-            timer.Dispose()
-        End Try
-        Return texts
-    End Function
-
-    ''' <summary>
-    ''' Mono's message box draws its message rather than holding it in a control, so its text is
-    ''' taken from the form's own string fields.
-    ''' </summary>
-    Private Shared Function MessageText(f As Form) As String
-        Dim parts As New List(Of String)
-        Dim t As Type = f.GetType()
-        While t IsNot Nothing AndAlso t IsNot GetType(Form)
-            For Each field As FieldInfo In t.GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.DeclaredOnly)
-                If field.FieldType Is GetType(String) Then parts.Add(CStr(field.GetValue(f)))
-            Next
-            t = t.BaseType
-        End While
-        parts.AddRange(f.Controls.Cast(Of Control).Select(Function(c) c.Text))
-        parts.Add(f.Text)
-        Return String.Join(vbLf, parts.Where(Function(p) Not String.IsNullOrEmpty(p)))
-    End Function
 
     ' Job 2: board scan and open.
     <Fact>

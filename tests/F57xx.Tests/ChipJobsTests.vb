@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The jobs that write and read the chip's fields from Form1 (JOBS.md 9-16), each from the
 ''' program's start on a board of its own. What reached the chip is read back through a second
@@ -16,33 +14,6 @@ Public Class ChipJobsTests
         Dim boards As IDictionary = DirectCast(GetType(FtdiMpsseSpi).GetField("boards", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing), IDictionary)
         Dim board As Object = boards(serial)
         Return CInt(board.GetType().GetField("HighByte").GetValue(board))
-    End Function
-
-    ''' <summary>
-    ''' Runs action and answers each message box it opens with the next answer; returns each box's
-    ''' message and caption.
-    ''' </summary>
-    Private Shared Function AnswerEach(action As Action, ParamArray answers As DialogResult()) As List(Of String)
-        Dim texts As New List(Of String)
-        Dim answered As New List(Of Form)
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       If f.Modal AndAlso f.Visible AndAlso Not answered.Contains(f) AndAlso texts.Count < answers.Length Then
-                                           answered.Add(f)
-                                           Dim message As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
-                                           texts.Add(If(message Is Nothing, "", CStr(message.GetValue(f))) & " | " & f.Text)
-                                           f.DialogResult = answers(texts.Count - 1)
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
-            action()
-        Finally
-            timer.Dispose()
-        End Try
-        Return texts
     End Function
 
     ' Job 9: each kind of bit-field control writes its field; a slider only once it rests 400 ms.
@@ -130,7 +101,7 @@ Public Class ChipJobsTests
             Pump()
             Assert.Equal(defaults.TX_PPF_Q, chip.TX_PPF_Q)
             Assert.Equal(CDec(defaults.TX_PPF_Q), form.nudTxPpfQ.Value)
-            Dim gainLut As F57xx.f57xx_GainLut = DirectCast(GetType(F57xx.Form1).GetField("gainLut", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(form), F57xx.f57xx_GainLut)
+            Dim gainLut As F57xx.f57xx_GainLut = AppForm.GainLut(form)
             Dim entry As LutEntryVga = gainLut.lutVga(100)
             Dim onChip As LutEntryVga = chip.readLocalLut_VgaStruct(100, 0)
             Assert.Equal({entry.vga2CtrlValue, entry.vga1CtrlValue, entry.vga2AuxValue, entry.vga1AuxValue, entry.vgaSw3p5Value, entry.vgaSw0p5Value},
@@ -188,9 +159,9 @@ Public Class ChipJobsTests
             Dim chip As F57XX_DLL.f57xx = OpenDut("JOB15")
             form.nudTxPpfQ.Value = 6
             Pump()
-            Dim texts As List(Of String) = AnswerEach(Sub() ClickOn(form.btnToggleReset), DialogResult.Yes, DialogResult.No, DialogResult.OK)
+            Dim texts As List(Of String) = AnswerMessageBoxes(Sub() ClickOn(form.btnToggleReset), DialogResult.Yes, DialogResult.No, DialogResult.OK)
             Assert.Equal(3, texts.Count)
-            Assert.StartsWith("Reset complete.", texts(2))
+            Assert.Contains("Reset complete.", texts(2))
             Assert.Equal(0US, chip.TX_PPF_Q)
             Assert.Equal(0D, form.nudTxPpfQ.Value)
         Finally
@@ -210,8 +181,8 @@ Public Class ChipJobsTests
             Assert.True(form.VerifyEveryWriteToolStripMenuItem.Checked)
             Dim verifyingDut As F57XX_DLL.f57xx = Dut(form)
             Assert.True(verifyingDut.READBACK_EVERY_WRITE)
-            AnswerEach(Sub() form.cbChipAddress.SelectedIndex = 3, DialogResult.OK)
-            Dim texts As List(Of String) = AnswerEach(Sub()
+            AnswerMessageBoxes(Sub() form.cbChipAddress.SelectedIndex = 3, DialogResult.OK)
+            Dim texts As List(Of String) = AnswerMessageBoxes(Sub()
                                                           form.nudTxPpfQ.Value = 6
                                                           Pump()
                                                       End Sub, DialogResult.OK, DialogResult.OK)

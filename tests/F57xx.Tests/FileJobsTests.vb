@@ -1,6 +1,3 @@
-Imports System.IO
-Imports System.Reflection
-
 ''' <summary>
 ''' Jobs 17 to 22: temperature measurement, the register read/write tab, the logs, the device
 ''' settings file and the gain lookup table, each driven from Form1 on the board stand-in.
@@ -324,10 +321,6 @@ Public Class FileJobsTests
                                   (i \ 3) Mod 2, (i \ 5) Mod 16, i Mod 8, (i \ 7) Mod 16))
         Next
         Return lines
-    End Function
-
-    Private Shared Function GainLut(form As F57xx.Form1) As F57xx.f57xx_GainLut
-        Return DirectCast(GetType(F57xx.Form1).GetField("gainLut", Instance).GetValue(form), F57xx.f57xx_GainLut)
     End Function
 
     <Theory>

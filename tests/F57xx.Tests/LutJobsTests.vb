@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The Gain LUT tab's three pages, the tab hooks, the SPI readback delay and the Help and File
 ''' menus, driven on Form1 as started on the board stand-in.
@@ -57,6 +55,7 @@ Public Class LutJobsTests
             form.trkGainLutIndex.Value = 10
             Pump()
             Assert.Equal("RECEIVE", form.lblLutEntryTxRx.Text)
+            Assert.Equal(CDec(GainLut(form).GetLookupTableVgaEntry(10).vga1CtrlValue), form.nudFastGainVga1Ctrl.Value)
             Assert.Equal(log, form.txtBitFieldLog.Text)
             form.btnGainLutUpdateNow.PerformClick()
             Assert.Equal("TRANSMIT", form.lblLutEntryTxRx.Text)
