@@ -268,6 +268,13 @@ Partial Public Class Form1
         Me.tabReceiveControls.TabPages("tabRxVgaFeSet").Show()
         Me.tabReceiveControls.TabPages("tabRxBias").Show()
         Me.tabReceiveControls.TabPages("tabRxCal").Show()
+        ' Mono leaves every page shown above visible over the selected one, where .NET hides them
+        ' on the next selection change; only each control's selected page stays shown.
+        For Each tabs As TabControl In {tabMainForm, tabTransmitControls, tabReceiveControls}
+            For Each page As TabPage In tabs.TabPages
+                If page IsNot tabs.SelectedTab Then page.Hide()
+            Next
+        Next
 
 
         '  Add a dynamic event handler for all of the DUTs.
