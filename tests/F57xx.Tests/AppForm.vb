@@ -4,9 +4,7 @@
 ''' </summary>
 Module AppForm
     Function StartForm(serial As String, Optional chipAddress As String = Nothing, Optional chipId As String = Nothing) As F57xx.Form1
-        Environment.SetEnvironmentVariable("F57XX_BOARDS", serial)
-        Environment.SetEnvironmentVariable("F57XX_CHIP_ADDRESS", chipAddress)
-        Environment.SetEnvironmentVariable("F57XX_CHIP_ID", chipId)
+        ConnectBoard(serial, chipAddress, chipId)
         Dim form As New F57xx.Form1()
         form.Show()
         Pump()

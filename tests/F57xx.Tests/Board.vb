@@ -5,10 +5,15 @@
 ''' every test starts from a chip of its own.
 ''' </summary>
 Module Board
-    Function OpenDut(serial As String, Optional chipAddress As String = Nothing, Optional chipId As String = Nothing) As F57XX_DLL.f57xx
+    ''' <summary>Sets the stand-in's settings: the one board connected and its chip.</summary>
+    Sub ConnectBoard(serial As String, chipAddress As String, chipId As String)
         Environment.SetEnvironmentVariable("F57XX_BOARDS", serial)
         Environment.SetEnvironmentVariable("F57XX_CHIP_ADDRESS", chipAddress)
         Environment.SetEnvironmentVariable("F57XX_CHIP_ID", chipId)
+    End Sub
+
+    Function OpenDut(serial As String, Optional chipAddress As String = Nothing, Optional chipId As String = Nothing) As F57XX_DLL.f57xx
+        ConnectBoard(serial, chipAddress, chipId)
         Dim dut As New F57XX_DLL.f57xx()
         Dim bcA As IDTftdi.FTDI_BOARD_CONFIGURATION
         Dim bcB As IDTftdi.FTDI_BOARD_CONFIGURATION
