@@ -276,17 +276,14 @@ Partial Public Class Form1
             ' Written at once, not after the slider delay: the delay holds one pending slider
             ' only, so in a run of updates every slider but the last would never be written.
             SEND_SLIDER_DATA = True
-            Try
-                ' Assigning an equal value raises no change event, so the handler is called
-                ' directly to force the write.
-                If trackbarToUpdate.Value = value Then
-                    control_ValueChanged(trackbarToUpdate, e)
-                Else
-                    trackbarToUpdate.Value = value
-                End If
-            Finally
-                SEND_SLIDER_DATA = False
-            End Try
+            ' Assigning an equal value raises no change event, so the handler is called directly
+            ' to force the write.
+            If trackbarToUpdate.Value = value Then
+                control_ValueChanged(trackbarToUpdate, e)
+            Else
+                trackbarToUpdate.Value = value
+            End If
+            SEND_SLIDER_DATA = False
             Exit Sub
         End If
         If controlType = NUMERIC_UPDOWN_TYPE Then
