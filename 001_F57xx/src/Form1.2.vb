@@ -131,6 +131,7 @@ Partial Public Class Form1
                 MessageBox.Show("Unable to load the required default Gain lookup table file." & vbNewLine & defaultGainLutPath & "Please make sure the file is present.  Please restore the file or reinstall the software." & vbNewLine & "The application will now exit.")
             End Using
             Application.Exit()
+            Exit Sub
         End Try
 
         '   Add in BitFieldLog

@@ -295,6 +295,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
+        ' Form1_Load left early when the default gain table could not be loaded.
+        If gainLut Is Nothing Then Exit Sub
         ' Readback is taken from the menu before GUI_DISPLAYED is set. The timers start only after
         ' that, because OpenBoard does nothing while GUI_DISPLAYED is False.
         dut.READBACK_EVERY_WRITE = VerifyEveryWriteToolStripMenuItem.Checked

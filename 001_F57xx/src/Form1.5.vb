@@ -666,6 +666,7 @@ Partial Public Class Form1
                                     + "The application will now exit.")
                 End Using
                 Application.Exit()
+                Exit Sub
             End Try
 
             Dim defaultProgrammingResult As DialogResult

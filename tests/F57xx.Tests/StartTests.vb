@@ -25,4 +25,24 @@ Public Class StartTests
             form.Close()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub WithoutTheDefaultGainTableTheFormSaysSoAndCloses()
+        Dim table As String = Path.Combine(Path.GetDirectoryName(Application.ExecutablePath), "F5728ZI_Default_Lookup_Table.csv")
+        File.Move(table, table & ".away")
+        Dim form As F57xx.Form1 = Nothing
+        ' Mono writes an exception that leaves Form1_Load to the console.
+        Dim console As New StringWriter()
+        Dim runnerConsole As TextWriter = System.Console.Out
+        System.Console.SetOut(console)
+        Try
+            Dim message As String = AnswerMessageBox(Sub() form = StartForm("NOTABLE"))
+            Assert.Contains("The application will now exit.", message)
+        Finally
+            System.Console.SetOut(runnerConsole)
+            File.Move(table & ".away", table)
+        End Try
+        Assert.DoesNotContain("Exception", console.ToString())
+        Assert.True(form.IsDisposed)
+    End Sub
 End Class
