@@ -127,10 +127,12 @@ Public Class logWindow
 
     Private Sub AppendLine(line As String)
         If enableBox IsNot Nothing AndAlso Not enableBox.Checked Then Return
-        ' Oldest entries are dropped, whole lines at a time, to stay within MaxLength.
+        ' Oldest entries are dropped, whole lines at a time, to stay within MaxLength. A quarter of
+        ' MaxLength at least goes at once, so a full log is not rewritten for every entry.
         Dim overflow As Integer = logBox.TextLength + line.Length - logBox.MaxLength
         If overflow > 0 Then
             Dim current As String = logBox.Text
+            overflow = Math.Max(overflow, logBox.MaxLength \ 4)
             Dim cut As Integer = If(overflow >= current.Length, -1, current.IndexOf(ControlChars.Lf, overflow - 1))
             logBox.Text = If(cut < 0, "", current.Substring(cut + 1))
         End If

@@ -249,6 +249,34 @@ Public Class FileJobsTests
             File.Delete(registerLogFile)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub AFullLogDropsItsOldestLinesInBlocksAndShowsTheNewestLast()
+        Dim form As F57xx.Form1 = StartForm("FULLLOG")
+        Try
+            form.chkEnableRegLog.Checked = True
+            Dim log As F57xx.logWindow = DirectCast(GetType(F57xx.Form1).GetField("logRegisterObj", Instance).GetValue(form), F57xx.logWindow)
+            Dim entry As Integer = 0
+            Do While form.txtRegisterLog.TextLength + 60 < form.txtRegisterLog.MaxLength
+                entry += 1
+                log.AddAddressedLogEntry(F57xx.logWindow.readWriteEnum.WRITE, 0, "FIELD_" & entry, CUInt(entry))
+            Loop
+            Dim firstLines As New HashSet(Of String)
+            For i As Integer = 1 To 50
+                entry += 1
+                log.AddAddressedLogEntry(F57xx.logWindow.readWriteEnum.WRITE, 0, "FIELD_" & entry, CUInt(entry))
+                Dim text As String = form.txtRegisterLog.Text
+                Assert.InRange(text.Length, 1, form.txtRegisterLog.MaxLength)
+                Assert.Matches("^\d\d:\d\d:\d\d\.\d{3}  Chip 0  WRITE        FIELD_\d+ = 0x", text)
+                Assert.EndsWith(String.Format("FIELD_{0} = 0x{0:X4}", entry) & vbLf, text)
+                firstLines.Add(text.Substring(0, text.IndexOf(vbLf)))
+            Next
+            ' Old lines go in blocks, not one for every new entry.
+            Assert.InRange(firstLines.Count, 1, 2)
+        Finally
+            form.Close()
+        End Try
+    End Sub
 #End Region
 
 #Region "20. Settings file"
