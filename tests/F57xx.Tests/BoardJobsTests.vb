@@ -249,8 +249,7 @@ Public Class BoardJobsTests
             Assert.NotEqual(dutObj.getDeviceInfo(F57XX_DEVICE.F5728ZI), form.rtbDeviceInfo.Text)
             Assert.Equal(F57XX_DEVICE.F5728ZJ, dutObj.pvt_device)
             Assert.Same(form.tabPageBlockDiagram, form.tabMainForm.SelectedTab)
-            Dim gainLut As Object = FormField(form, "gainLut")
-            Assert.Equal("F5728ZJ_Default_Lookup_Table.csv", IO.Path.GetFileName(CStr(gainLut.lutFileName)))
+            Assert.Equal("F5728ZJ_Default_Lookup_Table.csv", IO.Path.GetFileName(GainLut(form).lutFileName))
             ' The ZJ defaults are on the chip: TX_PA_BIAS 8 (the ZI default is 11).
             Assert.Equal(8, ChipRegister("BJDEV1", 35) And &HF)
             Assert.Equal(8US, dutObj.TX_PA_BIAS)
@@ -276,7 +275,7 @@ Public Class BoardJobsTests
 
             Assert.Equal(Dut(form).getDeviceInfo(F57XX_DEVICE.F5728ZK), form.rtbDeviceInfo.Text)
             Assert.Equal(F57XX_DEVICE.F5728ZK, Dut(form).pvt_device)
-            Assert.Equal("F5728ZK_Default_Lookup_Table.csv", IO.Path.GetFileName(CStr(FormField(form, "gainLut").lutFileName)))
+            Assert.Equal("F5728ZK_Default_Lookup_Table.csv", IO.Path.GetFileName(GainLut(form).lutFileName))
             Assert.Equal(onChip, form.chkTxEn.Checked)
             ' No defaults were programmed.
             Assert.Equal(onChip, ChipTxEn("BJDEV2"))
