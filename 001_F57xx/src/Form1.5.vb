@@ -410,6 +410,7 @@ Partial Public Class Form1
         Dim totalCount As Integer
         Dim testNeeded As Boolean = False
         OpenBoard(testNeeded)
+        tmrAutoClose.Enabled = False 'disables auto-disconnect timer
 
         totalCount = controlDictionaryToField.Keys.Count
         ToolStripProgressBar.Value = 0
@@ -495,6 +496,7 @@ Partial Public Class Form1
             Next 'Next field in dictionary entry
 
         Next 'Next control to update
+        tmrAutoClose.Enabled = True 're-enables auto-disconnect timer
 
         ToolStripProgressBar.Value = totalCount
         ToolStripSentLabel.ForeColor = Color.Black

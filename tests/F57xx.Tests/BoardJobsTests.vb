@@ -126,6 +126,24 @@ Public Class BoardJobsTests
         End Try
     End Sub
 
+    ' Job 2: Write All runs longer than the idle interval; the board stays open to its last write
+    ' and closes by itself once the run is over.
+    <Fact>
+    Public Sub WriteAllHoldsTheAutoCloseOffUntilItsLastWrite()
+        Dim form As F57xx.Form1 = StartForm("BJHOLD")
+        Try
+            Dim autoClose As Timer = DirectCast(FormField(form, "tmrAutoClose"), Timer)
+            autoClose.Interval = 100
+            Click(form, "btnUpdateAll_Click")
+            Assert.True(Dut(form).IsOpen)
+            Assert.True(autoClose.Enabled)
+            NoMessageBox(Sub() Pump(400))
+            Assert.False(Dut(form).IsOpen)
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
     ' Job 3: board choice.
     <Fact>
     Public Sub ChoosingTheSecondBoardOpensItAndWritesGoToItsChip()
