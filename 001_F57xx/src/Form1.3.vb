@@ -396,7 +396,7 @@ Partial Public Class Form1
                         ' selected.
                         If dut.IsOpen AndAlso cbChipWriteMHz.SelectedIndex > -1 Then
                             dut.WriteFrequencyMHz = Convert.ToDouble(cbChipWriteMHz.Items(cbChipWriteMHz.SelectedIndex))
-                            dut.ReadFrequencyMHz = Convert.ToDouble(cbChipWriteMHz.Items(cbChipReadMHz.SelectedIndex))
+                            dut.ReadFrequencyMHz = Convert.ToDouble(cbChipReadMHz.Items(cbChipReadMHz.SelectedIndex))
                         End If
                         ' Cleared once open returns without throwing, even if the board did not
                         ' open. If open throws, the flag stays True for the next attempt.
