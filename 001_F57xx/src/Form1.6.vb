@@ -136,7 +136,7 @@ Partial Public Class Form1
                     ' With an even count, the median is the mean of the two middle slots. For
                     ' example, sorted [10,12,15,17] uses slots 1 and 2: (12+15)/2 = 13.5, which
                     ' rounds to 14.
-                    adcMedian = Math.Round((adcRepeat_holder(Math.Round(adcRepeat_holder.Count / 2) - 1) + adcRepeat_holder(Math.Round(adcRepeat_holder.Count / 2))) / 2)
+                    adcMedian = Math.Round((CInt(adcRepeat_holder(Math.Round(adcRepeat_holder.Count / 2) - 1)) + CInt(adcRepeat_holder(Math.Round(adcRepeat_holder.Count / 2)))) / 2)
                 Else
                     ' With an odd count, the median is the middle slot. For example, a count of 5
                     ' gives Floor(2.5) = 2, the third value.
@@ -477,7 +477,12 @@ Partial Public Class Form1
                 Using New CenteredMessageBox(Me)
                     MessageBox.Show(ex.Message)
                 End Using
-                ' The flag is cleared here because Exit Sub skips the reset at the end.
+                ' The flag is cleared and layouts resumed here because Exit Sub skips the reset at the end.
+                senderControl.ResumeLayout(False)
+                For Each controlString As String In syncObj.GetChildControlNames
+                    Me.Controls.Find(controlString, True)(0).ResumeLayout(False)
+                Next
+                Me.ResumeLayout(True)
                 CONTROL_CHANGED_VALUE = False
                 Exit Sub
             End Try
