@@ -1026,7 +1026,7 @@ Partial Class Form1
         Me.TableLayoutPanel11.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 45.0!))
         Me.TableLayoutPanel11.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
         Me.TableLayoutPanel11.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
-        Me.TableLayoutPanel11.Controls.Add(Me.btnReadAllRegister, 0, 2)
+        Me.TableLayoutPanel11.Controls.Add(Me.btnReadAllRegister, 1, 2)
         Me.TableLayoutPanel11.Controls.Add(Me.btnUpdateAllRegister, 0, 2)
         Me.TableLayoutPanel11.Controls.Add(Me.btnSaveRegisterLog, 6, 2)
         Me.TableLayoutPanel11.Controls.Add(Me.btnClearRegisterLog, 5, 2)
