@@ -31,11 +31,10 @@ Partial Public Class Form1
                 deviceSettingOpenPath = System.IO.Path.GetDirectoryName(selectedPath)
                 Try
                     dut.loadSettingsFile(selectDeviceSettingsFileDialog.FileName)
-                    ' The loaded settings are programmed here and again further down. Only the
-                    ' second result list is logged.
-                    dut.ProgramDevice()
-                    logBitFieldObj.AddAddressedLogEntry(CInt(cbChipAddress.Items(cbChipAddress.SelectedIndex)), "Programming device from settings file")
+                    ' The board is opened first, then the loaded settings are programmed once and
+                    ' the result list is logged.
                     Dim success As Boolean = OpenBoard(False)
+                    logBitFieldObj.AddAddressedLogEntry(CInt(cbChipAddress.Items(cbChipAddress.SelectedIndex)), "Programming device from settings file")
                     Dim setDeviceResult As List(Of KeyValuePair(Of String, UShort)) = dut.ProgramDevice
                     For Each errStringPair As KeyValuePair(Of String, UShort) In setDeviceResult
                         ' Entries whose key starts with "REGISTER" are left out of the log.
@@ -147,8 +146,11 @@ Partial Public Class Form1
             End If
         Catch ex As Exception
             'The catch all parent class error
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("Unable to search for F57xx devices on the SPI bus." & vbNewLine & ex.Message, "Error identifying device address", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Using
         End Try
-        ' Exceptions are swallowed above, so the button and auto-close timer are always restored.
+        ' Exceptions are handled above, so the button and auto-close timer are always restored.
         btnSpiAddrSearch.Enabled = True
         tmrAutoClose.Enabled = True
     End Sub
@@ -200,6 +202,9 @@ Partial Public Class Form1
             End If
         Catch ex As Exception
             'The catch all parent class error
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("Unable to determine the type of device on the evaluation board." & vbNewLine & ex.Message, "Error identifying device type", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Using
         End Try
         tmrAutoClose.Enabled = True
         btnAutoDetectDevice.Enabled = True
@@ -476,6 +481,7 @@ Partial Public Class Form1
                     End Using
                 End If
                 Dim success As Boolean = OpenBoard(False)
+                Dim lutWritten As Boolean = False
                 Try
                     ' The clear timer is stopped so it cannot wipe the bar while the table is
                     ' written.
@@ -490,6 +496,7 @@ Partial Public Class Form1
                     ' Writes the entire cached front-end and VGA tables to the selected chip in
                     ' one call.
                     dut.writeLutStatic(gainLut.lutFe, gainLut.lutVga, CByte(cbChipAddress.Items(cbChipAddress.SelectedIndex)))
+                    lutWritten = True
                 Catch ex As Exception
                     ' When an inner exception is present, its message is used for the log and the
                     ' dialog instead of the outer one.
@@ -509,10 +516,12 @@ Partial Public Class Form1
                 End Try
                 ' This tail runs after the Catch as well, so the auto-close timer is re-enabled on
                 ' both paths.
-                ToolStripProgressBar.Value = 100
-                Me.Invoke(New MyDelegate(AddressOf updateProgressBar))
-                ToolStripSentLabel.Text = "Gain LUT Data Programmed!"
-                ToolStripSentLabel.ForeColor = Color.Black
+                If lutWritten Then
+                    ToolStripProgressBar.Value = 100
+                    Me.Invoke(New MyDelegate(AddressOf updateProgressBar))
+                    ToolStripSentLabel.Text = "Gain LUT Data Programmed!"
+                    ToolStripSentLabel.ForeColor = Color.Black
+                End If
                 If tmrProgressBarClear.Enabled Then tmrProgressBarClear.Enabled = False
                 tmrProgressBarClear.Enabled = True
                 ' Invoke runs updateTaskBar synchronously on the UI thread, after the status text

@@ -428,6 +428,13 @@ Public Class FileJobsTests
                 Assert.Equal({fe.lna1CtrlValue, fe.rfVga_lna2_CtrlValue, fe.vga2BiasValue, fe.vga1BiasValue},
                              {chipFe.lna1CtrlValue, chipFe.lna2CtrlValue, chipFe.vga2BiasValue, chipFe.vga1BiasValue})
             Next
+
+            ' A table that does not read back is reported, and the status does not call it programmed.
+            form.VerifyEveryWriteToolStripMenuItem.PerformClick()
+            AnswerMessageBoxes(Sub() form.cbChipAddress.SelectedIndex = 3, DialogResult.OK)
+            said = AnswerMessageBoxes(Sub() form.ProgramGainLutToolStripMenuItem.PerformClick(), DialogResult.OK, DialogResult.OK)
+            Assert.StartsWith("Exception in writing Gain LUT entry to hardware", said(0))
+            Assert.NotEqual("Gain LUT Data Programmed!", form.ToolStripSentLabel.Text)
         Finally
             form.Close()
             File.Delete(goodFile)
