@@ -231,6 +231,8 @@ Partial Public Class Form1
                     Using New CenteredMessageBox(Me)
                         MessageBox.Show("Unkown device type.  Please contact your Elmerex FAE for assistance.")
                     End Using
+                    GAIN_LUT_COMMAND_EXECUTED = False
+                    Exit Sub
                 End If
                 'Then update all the controls, which will then program the devices appropriately, then clear the flag
                 updateControlAndHardware(trkTxVga1Gain, defaultSettings("pvt_TXVGA1_CTRL"))
@@ -513,17 +515,16 @@ Partial Public Class Form1
     End Sub
     ''' <summary>
     ''' Pushes the stored table entry at the chosen index into the Rx or Tx set registers without
-    ''' changing the table or SRAM. gainLut must already be loaded, since the entries are read
-    ''' before the checks below.
+    ''' changing the table or SRAM. Does nothing unless both dut and gainLut are set.
     ''' </summary>
     Private Sub updateDirectEntry()
         Dim sramIndex As Byte = CByte(trkRegisterLutIndex.Value)
         Dim newFeEntry As LutEntryFe
         Dim newVgaEntry As LutEntryVga
-        newFeEntry = gainLut.GetLookupTableFeEntry(sramIndex)
-        newVgaEntry = gainLut.GetLookupTableVgaEntry(sramIndex)
         If Not IsNothing(dut) Then
             If Not IsNothing(gainLut) Then
+                newFeEntry = gainLut.GetLookupTableFeEntry(sramIndex)
+                newVgaEntry = gainLut.GetLookupTableVgaEntry(sramIndex)
                 Try
                     Dim feStringEnumeration As List(Of KeyValuePair(Of String, UInt16))
                     Dim vgaStringEnumeration As List(Of KeyValuePair(Of String, UInt16))
