@@ -161,7 +161,7 @@ Public Class f57xx_GainLut
                 ' failed load keeps the previous table and file name.
                 Dim newLutVga As New Dictionary(Of UInteger, LutEntryVga)
                 Dim newLutFe As New Dictionary(Of UInteger, LutEntryFe)
-                Dim sr As New System.IO.StreamReader(value)
+                Using sr As New System.IO.StreamReader(value)
                 Dim line As String
                 Do
                     lineNumber += 1UI
@@ -276,7 +276,7 @@ Public Class f57xx_GainLut
                     End If
 
                 Loop Until line Is Nothing
-                sr.Close()
+                End Using
 
                 '/ throw exception if number of rows is incorrect
                 If rowCount <> ROW_COUNT Then
