@@ -100,14 +100,14 @@ Partial Public Class f57xx
             readError = False
             IoInterface.WriteSpiBytes(writeData, writeData.Length, chipSelect, True, 17)
             If READBACK_EVERY_WRITE = False Then Exit Sub
-            Dim readbackLutVga As LutEntryVga = Me.readLocalLut_VgaStruct(lutAddress, chipAddress)
+            Dim readbackLutVga As LutEntryVga = Me.readLocalLut_VgaStruct(lutAddress, chipAddr)
             If (readbackLutVga.vga2CtrlValue = vga2CtrlValue) And
                 (readbackLutVga.vga1CtrlValue = vga1CtrlValue) And
                 (readbackLutVga.vga2AuxValue = vga2AuxValue) And
                 (readbackLutVga.vga1AuxValue = vga1AuxValue) And
                 (readbackLutVga.vgaSw3p5Value = vgaSw3p5Value) And
                 (readbackLutVga.vgaSw0p5Value = vgaSw0p5Value) Then Exit Sub
-            readbackLutVga = Me.readLocalLut_VgaStruct(lutAddress, chipAddress)
+            readbackLutVga = Me.readLocalLut_VgaStruct(lutAddress, chipAddr)
             If Not ((readbackLutVga.vga2CtrlValue = vga2CtrlValue) And
                 (readbackLutVga.vga1CtrlValue = vga1CtrlValue) And
                 (readbackLutVga.vga2AuxValue = vga2AuxValue) And
@@ -139,13 +139,13 @@ Partial Public Class f57xx
             readError = False
             IoInterface.WriteSpiBytes(writeData, writeData.Length, chipSelect, True, 17)
             If READBACK_EVERY_WRITE = False Then Exit Sub
-            Dim readbackLutTxFe As LutEntryTxFe = Me.readLocalLut_TxFeStruct(lutAddress, chipAddress)
+            Dim readbackLutTxFe As LutEntryTxFe = Me.readLocalLut_TxFeStruct(lutAddress, chipAddr)
             If Not ((Not readbackLutTxFe.rfVgaCtrlValue = rfVgaCtrlValue) Or
                 (Not readbackLutTxFe.vga2BiasValue = vga2BiasValue) Or
                 (Not readbackLutTxFe.vga1BiasValue = vga1BiasValue)) Then
                 Exit Sub
             End If
-            readbackLutTxFe = Me.readLocalLut_TxFeStruct(lutAddress, chipAddress)
+            readbackLutTxFe = Me.readLocalLut_TxFeStruct(lutAddress, chipAddr)
             If (Not readbackLutTxFe.rfVgaCtrlValue = rfVgaCtrlValue) Or
                 (Not readbackLutTxFe.vga2BiasValue = vga2BiasValue) Or
                 (Not readbackLutTxFe.vga1BiasValue = vga1BiasValue) Then
@@ -180,14 +180,14 @@ Partial Public Class f57xx
             readError = False
             IoInterface.WriteSpiBytes(writeData, writeData.Length, chipSelect, True, 17)
             If READBACK_EVERY_WRITE = False Then Exit Sub
-            Dim readbackLutRxFe As LutEntryRxFe = Me.readLocalLut_RxFeStruct(lutAddress, chipAddress)
+            Dim readbackLutRxFe As LutEntryRxFe = Me.readLocalLut_RxFeStruct(lutAddress, chipAddr)
             If Not ((Not readbackLutRxFe.lna1CtrlValue = lna1CtrlValue) Or
                 (Not readbackLutRxFe.lna2CtrlValue = lna2CtrlValue) Or
                 (Not readbackLutRxFe.vga2BiasValue = vga2BiasValue) Or
                 (Not readbackLutRxFe.vga1BiasValue = vga1BiasValue)) Then
                 Exit Sub
             End If
-            readbackLutRxFe = Me.readLocalLut_RxFeStruct(lutAddress, chipAddress)
+            readbackLutRxFe = Me.readLocalLut_RxFeStruct(lutAddress, chipAddr)
             If (Not readbackLutRxFe.lna1CtrlValue = lna1CtrlValue) Or
                 (Not readbackLutRxFe.lna2CtrlValue = lna2CtrlValue) Or
                 (Not readbackLutRxFe.vga2BiasValue = vga2BiasValue) Or
@@ -244,14 +244,14 @@ Partial Public Class f57xx
             ' counts. The first address that still fails ends the scan, and the whole table is
             ' written again.
             For vgaAddress = 0 To 127
-                Dim readbackLutVga As LutEntryVga = Me.readLocalLut_VgaStruct(vgaAddress, chipAddress)
-                Dim readbackLutRxFe As LutEntryRxFe = Me.readLocalLut_RxFeStruct(vgaAddress, chipAddress)
+                Dim readbackLutVga As LutEntryVga = Me.readLocalLut_VgaStruct(vgaAddress, chipAddr)
+                Dim readbackLutRxFe As LutEntryRxFe = Me.readLocalLut_RxFeStruct(vgaAddress, chipAddr)
 
                 If (Not (readbackLutRxFe.lna1CtrlValue = lutFe(vgaAddress).lna1CtrlValue)) Or
                     (Not (readbackLutRxFe.lna2CtrlValue = lutFe(vgaAddress).rfVga_lna2_CtrlValue)) Or
                     (Not (readbackLutRxFe.vga2BiasValue = lutFe(vgaAddress).vga2BiasValue)) Or
                     (Not (readbackLutRxFe.vga1BiasValue = lutFe(vgaAddress).vga1BiasValue)) Then
-                    readbackLutRxFe = Me.readLocalLut_RxFeStruct(vgaAddress, chipAddress)
+                    readbackLutRxFe = Me.readLocalLut_RxFeStruct(vgaAddress, chipAddr)
                     If (Not (readbackLutRxFe.lna1CtrlValue = lutFe(vgaAddress).lna1CtrlValue)) Or
                         (Not (readbackLutRxFe.lna2CtrlValue = lutFe(vgaAddress).rfVga_lna2_CtrlValue)) Or
                         (Not (readbackLutRxFe.vga2BiasValue = lutFe(vgaAddress).vga2BiasValue)) Or
@@ -265,7 +265,7 @@ Partial Public Class f57xx
                     (readbackLutVga.vga1AuxValue = lutVga(vgaAddress).vga1AuxValue) And
                     (readbackLutVga.vgaSw3p5Value = lutVga(vgaAddress).vgaSw3p5Value) And
                     (readbackLutVga.vgaSw0p5Value = lutVga(vgaAddress).vgaSw0p5Value))) Then
-                    readbackLutVga = Me.readLocalLut_VgaStruct(vgaAddress, chipAddress)
+                    readbackLutVga = Me.readLocalLut_VgaStruct(vgaAddress, chipAddr)
                     If (Not ((readbackLutVga.vga2CtrlValue = lutVga(vgaAddress).vga2CtrlValue) And
                         (readbackLutVga.vga1CtrlValue = lutVga(vgaAddress).vga1CtrlValue) And
                         (readbackLutVga.vga2AuxValue = lutVga(vgaAddress).vga2AuxValue) And
@@ -379,18 +379,18 @@ Partial Public Class f57xx
     Public Function readLocalLut_TxFeStruct(ByVal lutAddress As Byte, ByVal chipAddress As Byte) As LutEntryTxFe
         If Not IoInterface.IsOpen Then Return New LutEntryTxFe
         Dim writeData(4) As Byte
-        writeData(0) = &H0 'No clk out
-        writeData(1) = (chipAddress And &H7F%)
-        writeData(2) = (lutAddress And &H7F%)
+        writeData(0) = 0 Or (chipAddress And &HF) << 2 Or &H1
+        writeData(1) = (lutAddress And &H7F8) >> 3
+        writeData(2) = ((lutAddress And &H7) << 5) Or &H0
         If pvt_readClockFrequencyMHz <> pvt_clockFrequencyMHz Then
             Me.ClockFrequencyMHz = pvt_readClockFrequencyMHz
         End If
         Dim readBytes As Byte() = IoInterface.WriteSpiBytesWithReadback(writeData, writeData.Length, chipSelect)
-        Dim LutData As UInt16 = CUInt((readBytes(3 + 0) << 8) And &H7F00%) Or readBytes(3 + 1)
+        Dim LutData As UInt16 = CUShort((CUInt(readBytes(3 + 0)) << 8) Or readBytes(3 + 1))
         Dim rtnStruct As LutEntryTxFe
-        rtnStruct.rfVgaCtrlValue = CByte((LutData And &H800s) >> 11)
-        rtnStruct.vga2BiasValue = CByte((LutData And &H70s) >> 4)
-        rtnStruct.vga1BiasValue = CByte((LutData And &HFs) >> 0)
+        rtnStruct.rfVgaCtrlValue = CByte((LutData And &H7800s) >> 11)
+        rtnStruct.vga2BiasValue = CByte((LutData And &H700s) >> 8)
+        rtnStruct.vga1BiasValue = CByte((LutData And &HF0s) >> 4)
         Return rtnStruct
     End Function
 
