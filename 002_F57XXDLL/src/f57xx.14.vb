@@ -630,15 +630,13 @@ Partial Public Class f57xx
                     Dim loc_readData2() As UInt32 = readRegister(loc_readAddress, 1, False)
                     If values(loop_readBackAddresses - 1) <> loc_readData2(0) Then
                         loc_foundAnError = True
+                        Exit For
                     Else
                         loc_foundAnError = False
                         ' if readback error, read the register again and see if there is 
                         ' still an error or if the first readback was in error
                         RaiseEvent RegisterReadError(Me, registerAddress + loop_readBackAddresses - 1)
-                        Exit For
                     End If
-                Else
-                    Exit For
                 End If
             Next
 

@@ -28,6 +28,11 @@ Public Class LibraryTests
         Assert.Equal(&HFFFUI, dut.readRegister(40))
         Dim ex As Exception = Assert.Throws(Of Exception)(Sub() dut.writeRegister(40, New UInt32() {1}))
         Assert.Contains("Readback error on register address 0x28", ex.Message)
+        ' Every register of a write is checked, not only the first: the ADC data in register 6
+        ' keeps its reading.
+        dut.chipAddress = 2
+        ex = Assert.Throws(Of Exception)(Sub() dut.writeRegister(5, New UInt32() {1, 2}))
+        Assert.Contains("Readback error on register address 0x06.  Wrote 0x002 Read 0x600.", ex.Message)
     End Sub
 
     <Fact>
