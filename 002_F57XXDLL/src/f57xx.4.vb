@@ -577,7 +577,7 @@ Partial Public Class f57xx
     ''' <summary>
     ''' Close errors are swallowed because an exception escaping a finalizer ends the process.
     ''' </summary>
-    Protected Sub Finalize()
+    Protected Overrides Sub Finalize()
         If Not IsNothing(IoInterface) Then
             If IoInterface.IsOpen Then
                 Try
