@@ -65,7 +65,7 @@ Public Class BoardJobsTests
         Assert.True(boxes.Count = 0, "Unexpected message box: " & String.Join(vbLf & "---" & vbLf, boxes))
     End Sub
 
-    ' Job 2: board scan and open.
+    ' Board scan and open.
     <Fact>
     Public Sub ABoardPluggedInAfterTheStartIsFoundAndOpenedAndItsRemovalAsksForOne()
         Dim form As F57xx.Form1 = StartForm(Nothing)
@@ -101,7 +101,7 @@ Public Class BoardJobsTests
         End Try
     End Sub
 
-    ' Job 2: auto-close after 10 s idle.
+    ' Auto-close after 10 s idle.
     <Fact>
     Public Sub AnIdleBoardIsClosedAndTheNextWriteOpensItAgain()
         Dim form As F57xx.Form1 = StartForm("BJIDLE")
@@ -126,7 +126,7 @@ Public Class BoardJobsTests
         End Try
     End Sub
 
-    ' Job 2: Write All runs longer than the idle interval; the board stays open to its last write
+    ' Write All runs longer than the idle interval; the board stays open to its last write
     ' and closes by itself once the run is over.
     <Fact>
     Public Sub WriteAllHoldsTheAutoCloseOffUntilItsLastWrite()
@@ -144,7 +144,7 @@ Public Class BoardJobsTests
         End Try
     End Sub
 
-    ' Job 3: board choice.
+    ' Board choice.
     <Fact>
     Public Sub ChoosingTheSecondBoardOpensItAndWritesGoToItsChip()
         Dim form As F57xx.Form1 = StartForm("BJA1,BJB2")
@@ -167,7 +167,7 @@ Public Class BoardJobsTests
         End Try
     End Sub
 
-    ' Job 4: chip address 0-7.
+    ' Chip address 0-7.
     <Fact>
     Public Sub TheChipAddressDecidesWhichChipTheWritesReach()
         Dim form As F57xx.Form1 = StartForm("BJADDR", chipAddress:="3")
@@ -192,7 +192,7 @@ Public Class BoardJobsTests
         End Try
     End Sub
 
-    ' Job 5: SPI write and read clocks.
+    ' SPI write and read clocks.
     <Fact>
     Public Sub TheWriteAndReadClocksAreSetForEachTransfer()
         Dim form As F57xx.Form1 = StartForm("BJCLK")
@@ -249,7 +249,7 @@ Public Class BoardJobsTests
         End Try
     End Sub
 
-    ' Job 6: device type, programming the defaults.
+    ' Device type, programming the defaults.
     <Fact>
     Public Sub ChoosingADeviceShowsItsInfoAndProgramsItsDefaultsAndGainTable()
         Dim form As F57xx.Form1 = StartForm("BJDEV1")
@@ -276,7 +276,7 @@ Public Class BoardJobsTests
         End Try
     End Sub
 
-    ' Job 6: device type, reading the chip back instead.
+    ' Device type, reading the chip back instead.
     <Fact>
     Public Sub ChoosingADeviceWithoutProgrammingReadsTheChipBack()
         Dim form As F57xx.Form1 = StartForm("BJDEV2")
@@ -303,7 +303,7 @@ Public Class BoardJobsTests
         End Try
     End Sub
 
-    ' Job 7: auto-detect device.
+    ' Auto-detect device.
     <Fact>
     Public Sub DetectSelectsTheDeviceTheChipReports()
         Dim form As F57xx.Form1 = StartForm("BJDET1", chipId:="00B")
@@ -349,7 +349,7 @@ Public Class BoardJobsTests
         End Try
     End Sub
 
-    ' Job 8: SPI address search.
+    ' SPI address search.
     <Fact>
     Public Sub SearchFindsTheChipAndTheAddressFollows()
         Dim form As F57xx.Form1 = StartForm("BJSRCH1", chipAddress:="5")

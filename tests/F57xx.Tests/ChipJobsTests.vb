@@ -1,5 +1,5 @@
 ''' <summary>
-''' The jobs that write and read the chip's fields from Form1 (JOBS.md 9-16), each from the
+''' The jobs that write and read the chip's fields from Form1, each from the
 ''' program's start on a board of its own. What reached the chip is read back through a second
 ''' driver on the same board (OpenDut), as a second program would see it.
 ''' </summary>
@@ -16,12 +16,12 @@ Public Class ChipJobsTests
         Return CInt(board.GetType().GetField("HighByte").GetValue(board))
     End Function
 
-    ' Job 9: each kind of bit-field control writes its field; a slider only once it rests 400 ms.
+    ' Each kind of bit-field control writes its field; a slider only once it rests 400 ms.
     <Fact>
     Public Sub BitFieldControlsWriteTheirFieldsToTheChip()
-        Dim form As F57xx.Form1 = StartForm("JOB9")
+        Dim form As F57xx.Form1 = StartForm("FIELDS")
         Try
-            Dim chip As F57XX_DLL.f57xx = OpenDut("JOB9")
+            Dim chip As F57XX_DLL.f57xx = OpenDut("FIELDS")
             form.chkTxPaEn.Checked = Not form.chkTxPaEn.Checked
             form.chkRxEn.Checked = Not form.chkRxEn.Checked
             form.nudTxPpfQ.Value = 5
@@ -42,16 +42,16 @@ Public Class ChipJobsTests
         End Try
     End Sub
 
-    ' Job 10: the pin boxes drive STANDBY (b2) and TRX (b4) of the board's GPIO high byte.
+    ' The pin boxes drive STANDBY (b2) and TRX (b4) of the board's GPIO high byte.
     <Fact>
     Public Sub PinBoxesDriveStandbyAndTrx()
-        Dim form As F57xx.Form1 = StartForm("JOB10")
+        Dim form As F57xx.Form1 = StartForm("PINS")
         Try
-            Assert.Equal(&H44, Pins("JOB10"))
+            Assert.Equal(&H44, Pins("PINS"))
             form.chkStandbyPin.Checked = False
             form.chkTrxPin.Checked = True
             Pump()
-            Assert.Equal(&H50, Pins("JOB10"))
+            Assert.Equal(&H50, Pins("PINS"))
             Assert.Equal(0US, Dut(form).STANDBY_GPIO)
             Assert.Equal(1US, Dut(form).TRX_GPIO)
         Finally
@@ -59,12 +59,12 @@ Public Class ChipJobsTests
         End Try
     End Sub
 
-    ' Job 11: All On / All Off set every enable or warm-up field of their group on the chip.
+    ' All On / All Off set every enable or warm-up field of their group on the chip.
     <Fact>
     Public Sub AllOnAndAllOffButtonsSetTheirGroup()
-        Dim form As F57xx.Form1 = StartForm("JOB11")
+        Dim form As F57xx.Form1 = StartForm("ALLONOFF")
         Try
-            Dim chip As F57XX_DLL.f57xx = OpenDut("JOB11")
+            Dim chip As F57XX_DLL.f57xx = OpenDut("ALLONOFF")
             Dim txEnable As String() = {"TX_BIAS_EN", "TX_LODRV_EN", "TX_MXR_EN", "TXVGA_EN", "TX_DRV_EN", "TX_PA_EN"}
             Dim rxWarmup As String() = {"RX_BIAS_WU_EN", "RX_LODRV_WU_EN", "RX_MXR_WU_EN", "RXVGA_WU_EN", "RX_LNA1_WU_EN", "RX_LNA2_WU_EN"}
             Dim read As Func(Of String, UShort) = Function(field) CUShort(GetType(F57XX_DLL.f57xx).GetProperty(field).GetValue(chip))
@@ -84,13 +84,13 @@ Public Class ChipJobsTests
         End Try
     End Sub
 
-    ' Job 12: Program Recommended Values writes the device's defaults, and with "Include Gain LUT
+    ' Program Recommended Values writes the device's defaults, and with "Include Gain LUT
     ' Data" also the loaded gain table.
     <Fact>
     Public Sub ProgramRecommendedValuesWritesDefaultsAndGainTable()
-        Dim form As F57xx.Form1 = StartForm("JOB12")
+        Dim form As F57xx.Form1 = StartForm("RECOMMEND")
         Try
-            Dim chip As F57XX_DLL.f57xx = OpenDut("JOB12")
+            Dim chip As F57XX_DLL.f57xx = OpenDut("RECOMMEND")
             Dim defaults As New F57XX_DLL.f57xx()
             defaults.SetDevice(form.cbChipDeviceType.Text)
             defaults.SetDeviceDefaults()
@@ -111,12 +111,12 @@ Public Class ChipJobsTests
         End Try
     End Sub
 
-    ' Job 13: Write All To Device puts every control's value back on the chip.
+    ' Write All To Device puts every control's value back on the chip.
     <Fact>
     Public Sub WriteAllPutsTheControlsOnTheChip()
-        Dim form As F57xx.Form1 = StartForm("JOB13")
+        Dim form As F57xx.Form1 = StartForm("WRITEALL")
         Try
-            Dim chip As F57XX_DLL.f57xx = OpenDut("JOB13")
+            Dim chip As F57XX_DLL.f57xx = OpenDut("WRITEALL")
             form.nudTxPpfQ.Value = 6
             form.trkTxVga1Gain.Value = 11
             Pump(600)
@@ -131,12 +131,12 @@ Public Class ChipJobsTests
         End Try
     End Sub
 
-    ' Job 14: Read All From Device shows in the controls what the chip holds.
+    ' Read All From Device shows in the controls what the chip holds.
     <Fact>
     Public Sub ReadAllShowsTheChipInTheControls()
-        Dim form As F57xx.Form1 = StartForm("JOB14")
+        Dim form As F57xx.Form1 = StartForm("READALL")
         Try
-            Dim chip As F57XX_DLL.f57xx = OpenDut("JOB14")
+            Dim chip As F57XX_DLL.f57xx = OpenDut("READALL")
             chip.TX_PPF_Q = 12
             chip.TXVGA1_CTRL = 13
             chip.TX_EN = If(form.chkTxEn.Checked, 0US, 1US)
@@ -150,13 +150,13 @@ Public Class ChipJobsTests
         End Try
     End Sub
 
-    ' Job 15: Toggle Reset Pin clears the chip; answered "No" to programming, the controls show
+    ' Toggle Reset Pin clears the chip; answered "No" to programming, the controls show
     ' the cleared chip.
     <Fact>
     Public Sub ToggleResetClearsTheChipAndTheControlsFollow()
-        Dim form As F57xx.Form1 = StartForm("JOB15")
+        Dim form As F57xx.Form1 = StartForm("RESETPIN")
         Try
-            Dim chip As F57XX_DLL.f57xx = OpenDut("JOB15")
+            Dim chip As F57XX_DLL.f57xx = OpenDut("RESETPIN")
             form.nudTxPpfQ.Value = 6
             Pump()
             Dim texts As List(Of String) = AnswerMessageBoxes(Sub() ClickOn(form.btnToggleReset), DialogResult.Yes, DialogResult.No, DialogResult.OK)
@@ -169,11 +169,11 @@ Public Class ChipJobsTests
         End Try
     End Sub
 
-    ' Job 16: Verify SPI Writes turns readback on; a write to an address with no chip does not
+    ' Verify SPI Writes turns readback on; a write to an address with no chip does not
     ' read back: it is logged, shown, and the board is reinitialised with verify off.
     <Fact>
     Public Sub VerifyWritesReportsAWriteThatDoesNotReadBack()
-        Dim form As F57xx.Form1 = StartForm("JOB16")
+        Dim form As F57xx.Form1 = StartForm("VERIFY")
         Try
             form.chkEnableBitFieldLog.Checked = True
             form.chkEnableRegLog.Checked = True

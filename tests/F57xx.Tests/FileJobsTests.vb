@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 17 to 22: temperature measurement, the register read/write tab, the logs, the device
+''' Temperature measurement, the register read/write tab, the logs, the device
 ''' settings file and the gain lookup table, each driven from Form1 on the board stand-in.
 ''' </summary>
 Public Class FileJobsTests
@@ -412,7 +412,7 @@ Public Class FileJobsTests
             Assert.DoesNotContain(said, Function(s) s.Contains("loaded successfully"))
             Assert.Equal(goodFile, GainLut(form).lutFileName)
 
-            ' Job 22: Control > Program Gain Lookup Table writes the loaded table to the chip.
+            ' Control > Program Gain Lookup Table writes the loaded table to the chip.
             form.ProgramGainLutToolStripMenuItem.PerformClick()
             Pump()
             Assert.Equal("Gain LUT Data Programmed!", form.ToolStripSentLabel.Text)
