@@ -7,7 +7,7 @@
 Public Class BoardJobsTests
     Private Const NO_BOARD As String = "Please connect USB interface board."
     Private Const BOARD_CONNECTED As String = "USB interface board connected."
-    ' CTRL_CFG, register 0: TX_EN is bit 10 (f57xx.12.vb read_CTRL_CFG).
+    ' CTRL_CFG, register 0: TX_EN is bit 10 (f57xx.ReadControl.vb read_CTRL_CFG).
     Private Const REG_CTRL_CFG As Integer = 0
     Private Const TX_EN_BIT As Integer = 10
 
