@@ -477,14 +477,7 @@ Partial Public Class Form1
                 Using New CenteredMessageBox(Me)
                     MessageBox.Show(ex.Message)
                 End Using
-                ' The flag is cleared and layouts resumed here because Exit Sub skips the reset at the end.
-                senderControl.ResumeLayout(False)
-                For Each controlString As String In syncObj.GetChildControlNames
-                    Me.Controls.Find(controlString, True)(0).ResumeLayout(False)
-                Next
-                Me.ResumeLayout(True)
-                CONTROL_CHANGED_VALUE = False
-                Exit Sub
+                ' Falls through to the end, which resumes the layouts and clears the flag.
             End Try
 
         Else
