@@ -481,7 +481,6 @@ Partial Public Class Form1
                     End Using
                 End If
                 Dim success As Boolean = OpenBoard(False)
-                Dim lutWritten As Boolean = False
                 Try
                     ' The clear timer is stopped so it cannot wipe the bar while the table is
                     ' written.
@@ -496,7 +495,11 @@ Partial Public Class Form1
                     ' Writes the entire cached front-end and VGA tables to the selected chip in
                     ' one call.
                     dut.writeLutStatic(gainLut.lutFe, gainLut.lutVga, CByte(cbChipAddress.Items(cbChipAddress.SelectedIndex)))
-                    lutWritten = True
+                    ' Reported as programmed only once the write has returned.
+                    ToolStripProgressBar.Value = 100
+                    Me.Invoke(New MyDelegate(AddressOf updateProgressBar))
+                    ToolStripSentLabel.Text = "Gain LUT Data Programmed!"
+                    ToolStripSentLabel.ForeColor = Color.Black
                 Catch ex As Exception
                     ' When an inner exception is present, its message is used for the log and the
                     ' dialog instead of the outer one.
@@ -516,12 +519,6 @@ Partial Public Class Form1
                 End Try
                 ' This tail runs after the Catch as well, so the auto-close timer is re-enabled on
                 ' both paths.
-                If lutWritten Then
-                    ToolStripProgressBar.Value = 100
-                    Me.Invoke(New MyDelegate(AddressOf updateProgressBar))
-                    ToolStripSentLabel.Text = "Gain LUT Data Programmed!"
-                    ToolStripSentLabel.ForeColor = Color.Black
-                End If
                 If tmrProgressBarClear.Enabled Then tmrProgressBarClear.Enabled = False
                 tmrProgressBarClear.Enabled = True
                 ' Invoke runs updateTaskBar synchronously on the UI thread, after the status text
