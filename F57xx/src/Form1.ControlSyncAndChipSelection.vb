@@ -201,6 +201,7 @@ Partial Public Class Form1
                         End Using
 
                     End If
+                    SETTING_DEFAULT_VALUES = False
                     Exit Sub
                 End Try
 
